@@ -1,0 +1,4 @@
+Partial Class barcodeForm
+    Inherits System.Windows.Forms.Form
+
+End Class
