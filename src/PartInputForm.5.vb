@@ -221,7 +221,7 @@ Partial Public Class partInputForm
             Exit Sub
         End If
         savenote.Visible = True
-        addQutBox.BackColor = RGB(220, 240, 190)
+        addQutBox.BackColor = ColorTranslator.FromOle(RGB(220, 240, 190))
         addQutBox.Enabled = False
         instocklabel.Enabled = False
         setToQut = 0
@@ -377,20 +377,20 @@ Partial Public Class partInputForm
         ChDir(imagepath)
 
         ' A cancelled dialog returns an empty name, and then nothing changes.
-        If FName.Substring(FName.LastIndexOf("\") + 1) = "" Then Exit Sub
+        If FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1) = "" Then Exit Sub
         ' A file already in the pictures folder is only referenced. Any other file is copied in
         ' under the same name.
-        If Trim(UCase(FName)) = UCase(path + FName.Substring(FName.LastIndexOf("\") + 1)) Then
-            Rub = FName.Substring(FName.LastIndexOf("\") + 1)
+        If Trim(UCase(FName)) = UCase(path + FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)) Then
+            Rub = FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)
         Else
-            Rub = FName.Substring(FName.LastIndexOf("\") + 1)
+            Rub = FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)
             FileCopy(FName, path + Rub)
         End If
         PictureBox.Text = Trim(Rub)
         PictureBox.Focus()
 
         On Error Resume Next
-        Pictureview.ImageLocation = NetPath + "Pictures\" + PictureBox.Text
+        Pictureview.ImageLocation = NetPath + "Pictures/" + PictureBox.Text
         Pictureview.Load()
     End Sub
 
@@ -426,7 +426,7 @@ Partial Public Class partInputForm
         If BuildCk.Checked = True Then
             BuildBut.BackColor = Color.LawnGreen
         Else
-            BuildBut.BackColor = RGB(220, 240, 190)
+            BuildBut.BackColor = ColorTranslator.FromOle(RGB(220, 240, 190))
         End If
     End Sub
 

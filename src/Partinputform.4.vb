@@ -15,7 +15,6 @@ Partial Public Class partInputForm
         Width = 768
         Height = 674 + 8
 
-        priceModule.partnew = 0
 
         If Val(partrec0.Documents0) <> 0 Then
             Docbut.BackColor = Color.DeepSkyBlue
@@ -41,7 +40,7 @@ Partial Public Class partInputForm
             Timer1.Interval = 200
             Timer1.Enabled = True
         Else
-            Me.addQutBox.BackColor = RGB(220, 240, 190)
+            Me.addQutBox.BackColor = ColorTranslator.FromOle(RGB(220, 240, 190))
             addQutBox.Enabled = False
             instocklabel.Enabled = False
         End If
@@ -167,7 +166,7 @@ Partial Public Class partInputForm
         If Trim(PictureBox.Text) = "" Then
             Me.Pictureview.ImageLocation = NetPath & "white.JPG"
         Else
-            Pictureview.ImageLocation = NetPath & "Pictures\" & Trim(partrec0.partpict0)
+            Pictureview.ImageLocation = NetPath & "Pictures/" & Trim(partrec0.partpict0)
         End If
         Pictureview.Load()
     End Sub

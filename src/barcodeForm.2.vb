@@ -133,7 +133,7 @@ Partial Public Class barcodeForm
         helpbox.Text = sender.tag
     End Sub
     Private Sub bNameCk_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PriceCk.Leave, DescripCk.Leave, bNameCk.Leave, priceRightJustCk.Leave, addchecksumCk.Leave, showboxCk.Leave
-        sender.ForeColor = RGB(64, 0, 0)
+        sender.ForeColor = ColorTranslator.FromOle(RGB(64, 0, 0))
     End Sub
     Private Sub Label9_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label15.MouseEnter, Label16.MouseEnter, Label17.MouseEnter, Label9.MouseEnter
         helpbox.Text = sender.tag

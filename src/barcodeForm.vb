@@ -245,32 +245,32 @@ Partial Public Class barcodeForm
 
     Private Sub ComboBox_Symbology_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Symbology.SelectedIndexChanged
         Select Case ComboBox_Symbology.SelectedIndex
-            Case 0 'Code 39
-                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code39
-            Case 1 'Code 39 + Checksum
-                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code39_Checksum
-            Case 2 'Extended Code 39
+            Case 0 'Code 128
+                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code128
+            Case 1 'Code 39 full ASCII
                 bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code39_Extended
-            Case 3 'Code 93
-                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code93
-            Case 4 'Code 128 A
-                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code128_A
-            Case 5 'Code 128 B
-                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code128_B
-            Case 6 'Code 128 C
-                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code128_C
-            Case 7 'Codabar
-                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Codabar
-            Case 8 'Postnet
-                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Postnet
-            Case 9 'Australian Post
-                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.AustralianPost
-            Case 10 'UPCA
+            Case 2 'Code 39
+                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code39
+            Case 3 'UPCA
                 bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Upca
-            Case 11 'UPCE
-                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Upce
-            Case 12 'EAN 8
+            Case 4 'EAN 13
+                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Ean13
+            Case 5 'EAN 8
                 bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Ean8
+            Case 6 'UPCE
+                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Upce
+            Case 7 'Code 93
+                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code93
+            Case 8 'UCC/EAN 128
+                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.UccEan128
+            Case 9 'Industrial 2 of 5
+                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Industrial2of5
+            Case 10 'Interleaved 2 of 5
+                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Interleaved2of5
+            Case 11 'Code 11
+                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code11
+            Case 12 'Codabar
+                bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Codabar
             Case Else
                 bcodeBox.SymbologyID = EaseSoftBarcode.Symbology.Code39
         End Select

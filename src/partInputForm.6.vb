@@ -198,7 +198,7 @@ Partial Public Class partInputForm
         If RollbackCk.CheckState = CheckState.Checked Then
             ' The rollback number is month * 31 + day; month 3 day 5 gives 98. Days never pass 31,
             ' so each day of the year gets its own number.
-            RBackNum.Text = Trim(Str(Month(Now) * 31 + Day(Now)))
+            RBackNum.Text = Trim(Str(Month(Now) * 31 + Now.Day))
             Beep()
             ' Ticking takes a snapshot of buy, cost, points and the four sells. Unticking writes
             ' that snapshot back, and reads zeros if nothing has been taken since the form was
@@ -285,7 +285,7 @@ Partial Public Class partInputForm
         If Trim(PictureBox.Text) = "" Then
             Pictureview.ImageLocation = NetPath & "white.JPG"
         Else
-            Pictureview.ImageLocation = NetPath & "Pictures\" & Trim(PictureBox.Text)
+            Pictureview.ImageLocation = NetPath & "Pictures/" & Trim(PictureBox.Text)
         End If
         Pictureview.Load()
     End Sub
@@ -332,7 +332,7 @@ Partial Public Class partInputForm
     End Sub
 
     Private Sub minStkCk_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles GSTCk.Leave, RollbackCk.Leave, AskQutCk.Leave, AskCostCk.Leave, AskDisCk.Leave, AskPriceCk.Leave, TempTagCk.Leave, DontPrnRetailCk.Leave, HireCk.Leave, OnHireCk.Leave, MustHaveCk.Leave, BuildCk.Leave, minStkCk.Leave
-        sender.ForeColor = RGB(0, 64, 0)
+        sender.ForeColor = ColorTranslator.FromOle(RGB(0, 64, 0))
     End Sub
 
     Private Sub exitPrnBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitPrnBut.Click
