@@ -156,7 +156,7 @@ Namespace EaseSoftBarcode
                     If t.Length = 11 Then shown = t & Mod10(t)
                 Case Symbology.Upce
                     format = ZXing.BarcodeFormat.UPC_E
-                    If t.Length = 7 Then shown = t & Mod10(Left(ZXing.OneD.UPCEReader.convertUPCEtoUPCA(t & "0"), 11))
+                    If t.Length = 7 Then shown = t & Mod10(ZXing.OneD.UPCEReader.convertUPCEtoUPCA(t & "0").Substring(0, 11))
                 Case Symbology.Ean8
                     format = ZXing.BarcodeFormat.EAN_8
                     If t.Length = 7 Then shown = t & Mod10(t)
@@ -172,7 +172,7 @@ Namespace EaseSoftBarcode
                 Case Symbology.Codabar
                     format = ZXing.BarcodeFormat.CODABAR
                     If AddCheckDigit Then
-                        Dim ends As Boolean = t.Length > 1 AndAlso "ABCD".Contains(UCase(Left(t, 1))) AndAlso "ABCD".Contains(UCase(Right(t, 1)))
+                        Dim ends As Boolean = t.Length > 1 AndAlso "ABCD".Contains(UCase(t.Chars(0))) AndAlso "ABCD".Contains(UCase(t.Chars(t.Length - 1)))
                         If Not ends Then t = "A" & t & "A"
                         Dim sum As Integer = 0
                         For Each c As Char In UCase(t)
@@ -180,7 +180,7 @@ Namespace EaseSoftBarcode
                             sum += CodabarSet.IndexOf(c)
                         Next
                         check = CodabarSet.Chars((16 - sum Mod 16) Mod 16)
-                        t = Left(t, t.Length - 1) & check & Right(t, 1)
+                        t = t.Substring(0, t.Length - 1) & check & t.Substring(t.Length - 1)
                         If AddCheckDigitToText Then shown = If(ends, t, TextToEncode & check)
                         check = ""
                     End If
