@@ -238,6 +238,7 @@ Partial Class Importform
         Me.helpBut.TabIndex = 3
         Me.helpBut.TabStop = False
         Me.helpBut.Tag = "Click for help"
+        Me.helpBut.Text = "?"
         Me.helpBut.UseVisualStyleBackColor = False
         '
         'tmaxbut
@@ -259,6 +260,7 @@ Partial Class Importform
         Me.tmaxbut.TabIndex = 1
         Me.tmaxbut.TabStop = False
         Me.tmaxbut.Tag = "Click to resize "
+        Me.tmaxbut.Text = "[ ]"
         Me.tmaxbut.UseVisualStyleBackColor = False
         '
         'texitbut
@@ -280,7 +282,7 @@ Partial Class Importform
         Me.texitbut.TabIndex = 0
         Me.texitbut.TabStop = False
         Me.texitbut.Tag = "Click to exit without importing"
-        Me.texitbut.Text = "      X"
+        Me.texitbut.Text = "X"
         Me.texitbut.UseVisualStyleBackColor = False
         '
         'Tminbut
@@ -302,6 +304,7 @@ Partial Class Importform
         Me.Tminbut.TabIndex = 2
         Me.Tminbut.TabStop = False
         Me.Tminbut.Tag = "Click to minimize "
+        Me.Tminbut.Text = "_"
         Me.Tminbut.UseVisualStyleBackColor = False
         '
         'topLabel
@@ -476,7 +479,7 @@ Partial Class Importform
         Me.Panel1.Controls.Add(Me.Label4)
         Me.Panel1.Location = New System.Drawing.Point(8, 6)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(682, 92)
+        Me.Panel1.Size = New System.Drawing.Size(682, 88)
         Me.Panel1.TabIndex = 0
         '
         'bwNameBox
@@ -644,7 +647,7 @@ Partial Class Importform
         'Label1
         '
         Me.Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label1.Location = New System.Drawing.Point(8, 128)
+        Me.Label1.Location = New System.Drawing.Point(8, 122)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(128, 24)
         Me.Label1.TabIndex = 101
@@ -654,7 +657,7 @@ Partial Class Importform
         'PartBox
         '
         Me.PartBox.BackColor = System.Drawing.Color.White
-        Me.PartBox.Location = New System.Drawing.Point(138, 129)
+        Me.PartBox.Location = New System.Drawing.Point(138, 123)
         Me.PartBox.MaxLength = 2
         Me.PartBox.Name = "PartBox"
         Me.PartBox.Size = New System.Drawing.Size(34, 22)
@@ -666,7 +669,7 @@ Partial Class Importform
         'Label7
         '
         Me.Label7.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label7.Location = New System.Drawing.Point(8, 153)
+        Me.Label7.Location = New System.Drawing.Point(8, 146)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(128, 24)
         Me.Label7.TabIndex = 102
@@ -676,7 +679,7 @@ Partial Class Importform
         'Catologbox
         '
         Me.Catologbox.BackColor = System.Drawing.Color.White
-        Me.Catologbox.Location = New System.Drawing.Point(138, 154)
+        Me.Catologbox.Location = New System.Drawing.Point(138, 147)
         Me.Catologbox.MaxLength = 2
         Me.Catologbox.Name = "Catologbox"
         Me.Catologbox.Size = New System.Drawing.Size(34, 22)
@@ -688,7 +691,7 @@ Partial Class Importform
         'banklabel
         '
         Me.banklabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.banklabel.Location = New System.Drawing.Point(8, 178)
+        Me.banklabel.Location = New System.Drawing.Point(8, 170)
         Me.banklabel.Name = "banklabel"
         Me.banklabel.Size = New System.Drawing.Size(128, 24)
         Me.banklabel.TabIndex = 103
@@ -698,7 +701,7 @@ Partial Class Importform
         'Desbox
         '
         Me.Desbox.BackColor = System.Drawing.Color.White
-        Me.Desbox.Location = New System.Drawing.Point(138, 179)
+        Me.Desbox.Location = New System.Drawing.Point(138, 171)
         Me.Desbox.MaxLength = 2
         Me.Desbox.Name = "Desbox"
         Me.Desbox.Size = New System.Drawing.Size(34, 22)
@@ -710,7 +713,7 @@ Partial Class Importform
         'Label11
         '
         Me.Label11.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label11.Location = New System.Drawing.Point(8, 203)
+        Me.Label11.Location = New System.Drawing.Point(8, 194)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(128, 24)
         Me.Label11.TabIndex = 104
@@ -720,7 +723,7 @@ Partial Class Importform
         'GroupBox
         '
         Me.GroupBox.BackColor = System.Drawing.Color.White
-        Me.GroupBox.Location = New System.Drawing.Point(138, 204)
+        Me.GroupBox.Location = New System.Drawing.Point(138, 195)
         Me.GroupBox.MaxLength = 2
         Me.GroupBox.Name = "GroupBox"
         Me.GroupBox.Size = New System.Drawing.Size(34, 22)
@@ -732,7 +735,7 @@ Partial Class Importform
         'Label39
         '
         Me.Label39.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label39.Location = New System.Drawing.Point(176, 203)
+        Me.Label39.Location = New System.Drawing.Point(176, 194)
         Me.Label39.Name = "Label39"
         Me.Label39.Size = New System.Drawing.Size(70, 24)
         Me.Label39.TabIndex = 105
@@ -742,7 +745,7 @@ Partial Class Importform
         'dfGroupBox
         '
         Me.dfGroupBox.BackColor = System.Drawing.Color.White
-        Me.dfGroupBox.Location = New System.Drawing.Point(248, 204)
+        Me.dfGroupBox.Location = New System.Drawing.Point(248, 195)
         Me.dfGroupBox.MaxLength = 15
         Me.dfGroupBox.Name = "dfGroupBox"
         Me.dfGroupBox.Size = New System.Drawing.Size(90, 22)
@@ -752,7 +755,7 @@ Partial Class Importform
         'Label35
         '
         Me.Label35.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label35.Location = New System.Drawing.Point(8, 228)
+        Me.Label35.Location = New System.Drawing.Point(8, 218)
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(128, 24)
         Me.Label35.TabIndex = 106
@@ -762,7 +765,7 @@ Partial Class Importform
         'buyBox
         '
         Me.buyBox.BackColor = System.Drawing.Color.White
-        Me.buyBox.Location = New System.Drawing.Point(138, 229)
+        Me.buyBox.Location = New System.Drawing.Point(138, 219)
         Me.buyBox.MaxLength = 2
         Me.buyBox.Name = "buyBox"
         Me.buyBox.Size = New System.Drawing.Size(34, 22)
@@ -774,7 +777,7 @@ Partial Class Importform
         'Label8
         '
         Me.Label8.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label8.Location = New System.Drawing.Point(8, 253)
+        Me.Label8.Location = New System.Drawing.Point(8, 242)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(128, 24)
         Me.Label8.TabIndex = 107
@@ -784,7 +787,7 @@ Partial Class Importform
         'Pricebox
         '
         Me.Pricebox.BackColor = System.Drawing.Color.White
-        Me.Pricebox.Location = New System.Drawing.Point(138, 254)
+        Me.Pricebox.Location = New System.Drawing.Point(138, 243)
         Me.Pricebox.MaxLength = 2
         Me.Pricebox.Name = "Pricebox"
         Me.Pricebox.Size = New System.Drawing.Size(34, 22)
@@ -796,7 +799,7 @@ Partial Class Importform
         'Label10
         '
         Me.Label10.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label10.Location = New System.Drawing.Point(8, 278)
+        Me.Label10.Location = New System.Drawing.Point(8, 266)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(128, 24)
         Me.Label10.TabIndex = 108
@@ -806,7 +809,7 @@ Partial Class Importform
         'Taxbox
         '
         Me.Taxbox.BackColor = System.Drawing.Color.White
-        Me.Taxbox.Location = New System.Drawing.Point(138, 279)
+        Me.Taxbox.Location = New System.Drawing.Point(138, 267)
         Me.Taxbox.MaxLength = 2
         Me.Taxbox.Name = "Taxbox"
         Me.Taxbox.Size = New System.Drawing.Size(34, 22)
@@ -818,7 +821,7 @@ Partial Class Importform
         'Label32
         '
         Me.Label32.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label32.Location = New System.Drawing.Point(176, 278)
+        Me.Label32.Location = New System.Drawing.Point(176, 266)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(70, 24)
         Me.Label32.TabIndex = 109
@@ -828,7 +831,7 @@ Partial Class Importform
         'dfTaxBox
         '
         Me.dfTaxBox.BackColor = System.Drawing.Color.White
-        Me.dfTaxBox.Location = New System.Drawing.Point(248, 279)
+        Me.dfTaxBox.Location = New System.Drawing.Point(248, 267)
         Me.dfTaxBox.MaxLength = 4
         Me.dfTaxBox.Name = "dfTaxBox"
         Me.dfTaxBox.Size = New System.Drawing.Size(90, 22)
@@ -839,7 +842,7 @@ Partial Class Importform
         'Label9
         '
         Me.Label9.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label9.Location = New System.Drawing.Point(8, 303)
+        Me.Label9.Location = New System.Drawing.Point(8, 290)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(128, 24)
         Me.Label9.TabIndex = 110
@@ -849,7 +852,7 @@ Partial Class Importform
         'WSalebox
         '
         Me.WSalebox.BackColor = System.Drawing.Color.White
-        Me.WSalebox.Location = New System.Drawing.Point(138, 304)
+        Me.WSalebox.Location = New System.Drawing.Point(138, 291)
         Me.WSalebox.MaxLength = 2
         Me.WSalebox.Name = "WSalebox"
         Me.WSalebox.Size = New System.Drawing.Size(34, 22)
@@ -861,7 +864,7 @@ Partial Class Importform
         'Label5
         '
         Me.Label5.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label5.Location = New System.Drawing.Point(176, 303)
+        Me.Label5.Location = New System.Drawing.Point(176, 290)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(70, 24)
         Me.Label5.TabIndex = 111
@@ -871,7 +874,7 @@ Partial Class Importform
         'WSalePerBox
         '
         Me.WSalePerBox.BackColor = System.Drawing.Color.White
-        Me.WSalePerBox.Location = New System.Drawing.Point(248, 304)
+        Me.WSalePerBox.Location = New System.Drawing.Point(248, 291)
         Me.WSalePerBox.MaxLength = 10
         Me.WSalePerBox.Name = "WSalePerBox"
         Me.WSalePerBox.Size = New System.Drawing.Size(90, 22)
@@ -883,7 +886,7 @@ Partial Class Importform
         'Label34
         '
         Me.Label34.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label34.Location = New System.Drawing.Point(8, 328)
+        Me.Label34.Location = New System.Drawing.Point(8, 314)
         Me.Label34.Name = "Label34"
         Me.Label34.Size = New System.Drawing.Size(128, 24)
         Me.Label34.TabIndex = 112
@@ -893,7 +896,7 @@ Partial Class Importform
         'bulkBox
         '
         Me.bulkBox.BackColor = System.Drawing.Color.White
-        Me.bulkBox.Location = New System.Drawing.Point(138, 329)
+        Me.bulkBox.Location = New System.Drawing.Point(138, 315)
         Me.bulkBox.MaxLength = 2
         Me.bulkBox.Name = "bulkBox"
         Me.bulkBox.Size = New System.Drawing.Size(34, 22)
@@ -905,7 +908,7 @@ Partial Class Importform
         'Label33
         '
         Me.Label33.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label33.Location = New System.Drawing.Point(176, 328)
+        Me.Label33.Location = New System.Drawing.Point(176, 314)
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(70, 24)
         Me.Label33.TabIndex = 113
@@ -915,7 +918,7 @@ Partial Class Importform
         'BulkPerBox
         '
         Me.BulkPerBox.BackColor = System.Drawing.Color.White
-        Me.BulkPerBox.Location = New System.Drawing.Point(248, 329)
+        Me.BulkPerBox.Location = New System.Drawing.Point(248, 315)
         Me.BulkPerBox.MaxLength = 10
         Me.BulkPerBox.Name = "BulkPerBox"
         Me.BulkPerBox.Size = New System.Drawing.Size(90, 22)
@@ -927,7 +930,7 @@ Partial Class Importform
         'Label25
         '
         Me.Label25.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label25.Location = New System.Drawing.Point(8, 353)
+        Me.Label25.Location = New System.Drawing.Point(8, 338)
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(128, 24)
         Me.Label25.TabIndex = 114
@@ -937,7 +940,7 @@ Partial Class Importform
         'Tradebox
         '
         Me.Tradebox.BackColor = System.Drawing.Color.White
-        Me.Tradebox.Location = New System.Drawing.Point(138, 354)
+        Me.Tradebox.Location = New System.Drawing.Point(138, 339)
         Me.Tradebox.MaxLength = 2
         Me.Tradebox.Name = "Tradebox"
         Me.Tradebox.Size = New System.Drawing.Size(34, 22)
@@ -949,7 +952,7 @@ Partial Class Importform
         'Label3
         '
         Me.Label3.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label3.Location = New System.Drawing.Point(176, 353)
+        Me.Label3.Location = New System.Drawing.Point(176, 338)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(70, 24)
         Me.Label3.TabIndex = 115
@@ -959,7 +962,7 @@ Partial Class Importform
         'TradePerBox
         '
         Me.TradePerBox.BackColor = System.Drawing.Color.White
-        Me.TradePerBox.Location = New System.Drawing.Point(248, 354)
+        Me.TradePerBox.Location = New System.Drawing.Point(248, 339)
         Me.TradePerBox.MaxLength = 10
         Me.TradePerBox.Name = "TradePerBox"
         Me.TradePerBox.Size = New System.Drawing.Size(90, 22)
@@ -971,7 +974,7 @@ Partial Class Importform
         'Label23
         '
         Me.Label23.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label23.Location = New System.Drawing.Point(8, 378)
+        Me.Label23.Location = New System.Drawing.Point(8, 362)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(128, 24)
         Me.Label23.TabIndex = 116
@@ -981,7 +984,7 @@ Partial Class Importform
         'Retailbox
         '
         Me.Retailbox.BackColor = System.Drawing.Color.White
-        Me.Retailbox.Location = New System.Drawing.Point(138, 379)
+        Me.Retailbox.Location = New System.Drawing.Point(138, 363)
         Me.Retailbox.MaxLength = 2
         Me.Retailbox.Name = "Retailbox"
         Me.Retailbox.Size = New System.Drawing.Size(34, 22)
@@ -993,7 +996,7 @@ Partial Class Importform
         'Label2
         '
         Me.Label2.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label2.Location = New System.Drawing.Point(176, 378)
+        Me.Label2.Location = New System.Drawing.Point(176, 362)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(70, 24)
         Me.Label2.TabIndex = 117
@@ -1003,7 +1006,7 @@ Partial Class Importform
         'RetailPerBox
         '
         Me.RetailPerBox.BackColor = System.Drawing.Color.White
-        Me.RetailPerBox.Location = New System.Drawing.Point(248, 379)
+        Me.RetailPerBox.Location = New System.Drawing.Point(248, 363)
         Me.RetailPerBox.MaxLength = 10
         Me.RetailPerBox.Name = "RetailPerBox"
         Me.RetailPerBox.Size = New System.Drawing.Size(90, 22)
@@ -1015,7 +1018,7 @@ Partial Class Importform
         'Label22
         '
         Me.Label22.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label22.Location = New System.Drawing.Point(352, 128)
+        Me.Label22.Location = New System.Drawing.Point(352, 122)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(128, 24)
         Me.Label22.TabIndex = 118
@@ -1025,7 +1028,7 @@ Partial Class Importform
         'pointsBox
         '
         Me.pointsBox.BackColor = System.Drawing.Color.White
-        Me.pointsBox.Location = New System.Drawing.Point(482, 129)
+        Me.pointsBox.Location = New System.Drawing.Point(482, 123)
         Me.pointsBox.MaxLength = 2
         Me.pointsBox.Name = "pointsBox"
         Me.pointsBox.Size = New System.Drawing.Size(34, 22)
@@ -1037,7 +1040,7 @@ Partial Class Importform
         'Label29
         '
         Me.Label29.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label29.Location = New System.Drawing.Point(520, 128)
+        Me.Label29.Location = New System.Drawing.Point(520, 122)
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(70, 24)
         Me.Label29.TabIndex = 119
@@ -1047,7 +1050,7 @@ Partial Class Importform
         'dfPointsBox
         '
         Me.dfPointsBox.BackColor = System.Drawing.Color.White
-        Me.dfPointsBox.Location = New System.Drawing.Point(592, 129)
+        Me.dfPointsBox.Location = New System.Drawing.Point(592, 123)
         Me.dfPointsBox.MaxLength = 1
         Me.dfPointsBox.Name = "dfPointsBox"
         Me.dfPointsBox.Size = New System.Drawing.Size(90, 22)
@@ -1058,7 +1061,7 @@ Partial Class Importform
         'Label12
         '
         Me.Label12.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label12.Location = New System.Drawing.Point(352, 153)
+        Me.Label12.Location = New System.Drawing.Point(352, 146)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(128, 24)
         Me.Label12.TabIndex = 120
@@ -1068,7 +1071,7 @@ Partial Class Importform
         'Stockbox
         '
         Me.Stockbox.BackColor = System.Drawing.Color.White
-        Me.Stockbox.Location = New System.Drawing.Point(482, 154)
+        Me.Stockbox.Location = New System.Drawing.Point(482, 147)
         Me.Stockbox.MaxLength = 2
         Me.Stockbox.Name = "Stockbox"
         Me.Stockbox.Size = New System.Drawing.Size(34, 22)
@@ -1080,7 +1083,7 @@ Partial Class Importform
         'Label30
         '
         Me.Label30.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label30.Location = New System.Drawing.Point(520, 153)
+        Me.Label30.Location = New System.Drawing.Point(520, 146)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(70, 24)
         Me.Label30.TabIndex = 121
@@ -1090,7 +1093,7 @@ Partial Class Importform
         'dfStockbox
         '
         Me.dfStockbox.BackColor = System.Drawing.Color.White
-        Me.dfStockbox.Location = New System.Drawing.Point(592, 154)
+        Me.dfStockbox.Location = New System.Drawing.Point(592, 147)
         Me.dfStockbox.MaxLength = 8
         Me.dfStockbox.Name = "dfStockbox"
         Me.dfStockbox.Size = New System.Drawing.Size(90, 22)
@@ -1100,7 +1103,7 @@ Partial Class Importform
         'Label27
         '
         Me.Label27.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label27.Location = New System.Drawing.Point(352, 178)
+        Me.Label27.Location = New System.Drawing.Point(352, 170)
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(128, 24)
         Me.Label27.TabIndex = 122
@@ -1110,7 +1113,7 @@ Partial Class Importform
         'OnOrderBox
         '
         Me.OnOrderBox.BackColor = System.Drawing.Color.White
-        Me.OnOrderBox.Location = New System.Drawing.Point(482, 179)
+        Me.OnOrderBox.Location = New System.Drawing.Point(482, 171)
         Me.OnOrderBox.MaxLength = 2
         Me.OnOrderBox.Name = "OnOrderBox"
         Me.OnOrderBox.Size = New System.Drawing.Size(34, 22)
@@ -1122,7 +1125,7 @@ Partial Class Importform
         'Label17
         '
         Me.Label17.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label17.Location = New System.Drawing.Point(520, 178)
+        Me.Label17.Location = New System.Drawing.Point(520, 170)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(70, 24)
         Me.Label17.TabIndex = 123
@@ -1132,7 +1135,7 @@ Partial Class Importform
         'dfOnOrderBox
         '
         Me.dfOnOrderBox.BackColor = System.Drawing.Color.White
-        Me.dfOnOrderBox.Location = New System.Drawing.Point(592, 179)
+        Me.dfOnOrderBox.Location = New System.Drawing.Point(592, 171)
         Me.dfOnOrderBox.MaxLength = 6
         Me.dfOnOrderBox.Name = "dfOnOrderBox"
         Me.dfOnOrderBox.Size = New System.Drawing.Size(90, 22)
@@ -1142,7 +1145,7 @@ Partial Class Importform
         'Label24
         '
         Me.Label24.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label24.Location = New System.Drawing.Point(352, 203)
+        Me.Label24.Location = New System.Drawing.Point(352, 194)
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(128, 24)
         Me.Label24.TabIndex = 124
@@ -1152,7 +1155,7 @@ Partial Class Importform
         'PackBox
         '
         Me.PackBox.BackColor = System.Drawing.Color.White
-        Me.PackBox.Location = New System.Drawing.Point(482, 204)
+        Me.PackBox.Location = New System.Drawing.Point(482, 195)
         Me.PackBox.MaxLength = 2
         Me.PackBox.Name = "PackBox"
         Me.PackBox.Size = New System.Drawing.Size(34, 22)
@@ -1164,7 +1167,7 @@ Partial Class Importform
         'Label21
         '
         Me.Label21.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label21.Location = New System.Drawing.Point(520, 203)
+        Me.Label21.Location = New System.Drawing.Point(520, 194)
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(70, 24)
         Me.Label21.TabIndex = 125
@@ -1174,7 +1177,7 @@ Partial Class Importform
         'dfPackBox
         '
         Me.dfPackBox.BackColor = System.Drawing.Color.White
-        Me.dfPackBox.Location = New System.Drawing.Point(592, 204)
+        Me.dfPackBox.Location = New System.Drawing.Point(592, 195)
         Me.dfPackBox.MaxLength = 6
         Me.dfPackBox.Name = "dfPackBox"
         Me.dfPackBox.Size = New System.Drawing.Size(90, 22)
@@ -1184,7 +1187,7 @@ Partial Class Importform
         'Label13
         '
         Me.Label13.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label13.Location = New System.Drawing.Point(352, 228)
+        Me.Label13.Location = New System.Drawing.Point(352, 218)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(128, 24)
         Me.Label13.TabIndex = 126
@@ -1194,7 +1197,7 @@ Partial Class Importform
         'Normbox
         '
         Me.Normbox.BackColor = System.Drawing.Color.White
-        Me.Normbox.Location = New System.Drawing.Point(482, 229)
+        Me.Normbox.Location = New System.Drawing.Point(482, 219)
         Me.Normbox.MaxLength = 2
         Me.Normbox.Name = "Normbox"
         Me.Normbox.Size = New System.Drawing.Size(34, 22)
@@ -1206,7 +1209,7 @@ Partial Class Importform
         'Label20
         '
         Me.Label20.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label20.Location = New System.Drawing.Point(520, 228)
+        Me.Label20.Location = New System.Drawing.Point(520, 218)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(70, 24)
         Me.Label20.TabIndex = 127
@@ -1216,7 +1219,7 @@ Partial Class Importform
         'dfNormbox
         '
         Me.dfNormbox.BackColor = System.Drawing.Color.White
-        Me.dfNormbox.Location = New System.Drawing.Point(592, 229)
+        Me.dfNormbox.Location = New System.Drawing.Point(592, 219)
         Me.dfNormbox.MaxLength = 6
         Me.dfNormbox.Name = "dfNormbox"
         Me.dfNormbox.Size = New System.Drawing.Size(90, 22)
@@ -1227,7 +1230,7 @@ Partial Class Importform
         'Label26
         '
         Me.Label26.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label26.Location = New System.Drawing.Point(352, 253)
+        Me.Label26.Location = New System.Drawing.Point(352, 242)
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(128, 24)
         Me.Label26.TabIndex = 128
@@ -1237,7 +1240,7 @@ Partial Class Importform
         'ReOrderBox
         '
         Me.ReOrderBox.BackColor = System.Drawing.Color.White
-        Me.ReOrderBox.Location = New System.Drawing.Point(482, 254)
+        Me.ReOrderBox.Location = New System.Drawing.Point(482, 243)
         Me.ReOrderBox.MaxLength = 2
         Me.ReOrderBox.Name = "ReOrderBox"
         Me.ReOrderBox.Size = New System.Drawing.Size(34, 22)
@@ -1249,7 +1252,7 @@ Partial Class Importform
         'Label16
         '
         Me.Label16.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label16.Location = New System.Drawing.Point(520, 253)
+        Me.Label16.Location = New System.Drawing.Point(520, 242)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(70, 24)
         Me.Label16.TabIndex = 129
@@ -1259,7 +1262,7 @@ Partial Class Importform
         'dfReOrderBox
         '
         Me.dfReOrderBox.BackColor = System.Drawing.Color.White
-        Me.dfReOrderBox.Location = New System.Drawing.Point(592, 254)
+        Me.dfReOrderBox.Location = New System.Drawing.Point(592, 243)
         Me.dfReOrderBox.MaxLength = 6
         Me.dfReOrderBox.Name = "dfReOrderBox"
         Me.dfReOrderBox.Size = New System.Drawing.Size(90, 22)
@@ -1270,7 +1273,7 @@ Partial Class Importform
         'Label14
         '
         Me.Label14.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label14.Location = New System.Drawing.Point(352, 278)
+        Me.Label14.Location = New System.Drawing.Point(352, 266)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(128, 24)
         Me.Label14.TabIndex = 130
@@ -1280,7 +1283,7 @@ Partial Class Importform
         'BinBox
         '
         Me.BinBox.BackColor = System.Drawing.Color.White
-        Me.BinBox.Location = New System.Drawing.Point(482, 279)
+        Me.BinBox.Location = New System.Drawing.Point(482, 267)
         Me.BinBox.MaxLength = 2
         Me.BinBox.Name = "BinBox"
         Me.BinBox.Size = New System.Drawing.Size(34, 22)
@@ -1292,7 +1295,7 @@ Partial Class Importform
         'Label38
         '
         Me.Label38.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label38.Location = New System.Drawing.Point(520, 278)
+        Me.Label38.Location = New System.Drawing.Point(520, 266)
         Me.Label38.Name = "Label38"
         Me.Label38.Size = New System.Drawing.Size(70, 24)
         Me.Label38.TabIndex = 131
@@ -1302,7 +1305,7 @@ Partial Class Importform
         'dfBinBox
         '
         Me.dfBinBox.BackColor = System.Drawing.Color.White
-        Me.dfBinBox.Location = New System.Drawing.Point(592, 279)
+        Me.dfBinBox.Location = New System.Drawing.Point(592, 267)
         Me.dfBinBox.MaxLength = 6
         Me.dfBinBox.Name = "dfBinBox"
         Me.dfBinBox.Size = New System.Drawing.Size(90, 22)
@@ -1312,7 +1315,7 @@ Partial Class Importform
         'Label15
         '
         Me.Label15.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label15.Location = New System.Drawing.Point(352, 303)
+        Me.Label15.Location = New System.Drawing.Point(352, 290)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(128, 24)
         Me.Label15.TabIndex = 132
@@ -1322,7 +1325,7 @@ Partial Class Importform
         'supplierbox
         '
         Me.supplierbox.BackColor = System.Drawing.Color.White
-        Me.supplierbox.Location = New System.Drawing.Point(482, 304)
+        Me.supplierbox.Location = New System.Drawing.Point(482, 291)
         Me.supplierbox.MaxLength = 2
         Me.supplierbox.Name = "supplierbox"
         Me.supplierbox.Size = New System.Drawing.Size(34, 22)
@@ -1334,7 +1337,7 @@ Partial Class Importform
         'Label44
         '
         Me.Label44.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label44.Location = New System.Drawing.Point(520, 303)
+        Me.Label44.Location = New System.Drawing.Point(520, 290)
         Me.Label44.Name = "Label44"
         Me.Label44.Size = New System.Drawing.Size(70, 24)
         Me.Label44.TabIndex = 133
@@ -1344,7 +1347,7 @@ Partial Class Importform
         'supLabel
         '
         Me.supLabel.BackColor = System.Drawing.Color.LightGoldenrodYellow
-        Me.supLabel.Location = New System.Drawing.Point(592, 304)
+        Me.supLabel.Location = New System.Drawing.Point(592, 291)
         Me.supLabel.MaxLength = 5
         Me.supLabel.Name = "supLabel"
         Me.supLabel.ReadOnly = True
@@ -1360,7 +1363,7 @@ Partial Class Importform
         Me.listsuppBut.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Green
         Me.listsuppBut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Honeydew
         Me.listsuppBut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.listsuppBut.Location = New System.Drawing.Point(638, 302)
+        Me.listsuppBut.Location = New System.Drawing.Point(638, 289)
         Me.listsuppBut.Name = "listsuppBut"
         Me.listsuppBut.Size = New System.Drawing.Size(44, 26)
         Me.listsuppBut.TabIndex = 33
@@ -1371,7 +1374,7 @@ Partial Class Importform
         'Label19
         '
         Me.Label19.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label19.Location = New System.Drawing.Point(352, 328)
+        Me.Label19.Location = New System.Drawing.Point(352, 314)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(128, 24)
         Me.Label19.TabIndex = 134
@@ -1381,7 +1384,7 @@ Partial Class Importform
         'Catbox
         '
         Me.Catbox.BackColor = System.Drawing.Color.White
-        Me.Catbox.Location = New System.Drawing.Point(482, 329)
+        Me.Catbox.Location = New System.Drawing.Point(482, 315)
         Me.Catbox.MaxLength = 2
         Me.Catbox.Name = "Catbox"
         Me.Catbox.Size = New System.Drawing.Size(34, 22)
@@ -1393,7 +1396,7 @@ Partial Class Importform
         'Label45
         '
         Me.Label45.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label45.Location = New System.Drawing.Point(520, 328)
+        Me.Label45.Location = New System.Drawing.Point(520, 314)
         Me.Label45.Name = "Label45"
         Me.Label45.Size = New System.Drawing.Size(70, 24)
         Me.Label45.TabIndex = 135
@@ -1403,7 +1406,7 @@ Partial Class Importform
         'catLabel
         '
         Me.catLabel.BackColor = System.Drawing.Color.LightGoldenrodYellow
-        Me.catLabel.Location = New System.Drawing.Point(592, 329)
+        Me.catLabel.Location = New System.Drawing.Point(592, 315)
         Me.catLabel.MaxLength = 3
         Me.catLabel.Name = "catLabel"
         Me.catLabel.ReadOnly = True
@@ -1419,7 +1422,7 @@ Partial Class Importform
         Me.listCatBut.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Green
         Me.listCatBut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Honeydew
         Me.listCatBut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.listCatBut.Location = New System.Drawing.Point(638, 327)
+        Me.listCatBut.Location = New System.Drawing.Point(638, 313)
         Me.listCatBut.Name = "listCatBut"
         Me.listCatBut.Size = New System.Drawing.Size(44, 26)
         Me.listCatBut.TabIndex = 35
@@ -1430,7 +1433,7 @@ Partial Class Importform
         'Label18
         '
         Me.Label18.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label18.Location = New System.Drawing.Point(352, 353)
+        Me.Label18.Location = New System.Drawing.Point(352, 338)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(128, 24)
         Me.Label18.TabIndex = 136
@@ -1440,7 +1443,7 @@ Partial Class Importform
         'PictureBox
         '
         Me.PictureBox.BackColor = System.Drawing.Color.White
-        Me.PictureBox.Location = New System.Drawing.Point(482, 354)
+        Me.PictureBox.Location = New System.Drawing.Point(482, 339)
         Me.PictureBox.MaxLength = 2
         Me.PictureBox.Name = "PictureBox"
         Me.PictureBox.Size = New System.Drawing.Size(34, 22)
@@ -1452,7 +1455,7 @@ Partial Class Importform
         'DepRemitLabel
         '
         Me.DepRemitLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.DepRemitLabel.Location = New System.Drawing.Point(8, 406)
+        Me.DepRemitLabel.Location = New System.Drawing.Point(8, 390)
         Me.DepRemitLabel.Name = "DepRemitLabel"
         Me.DepRemitLabel.Size = New System.Drawing.Size(128, 24)
         Me.DepRemitLabel.TabIndex = 137
@@ -1462,7 +1465,7 @@ Partial Class Importform
         'NoteBox
         '
         Me.NoteBox.BackColor = System.Drawing.Color.White
-        Me.NoteBox.Location = New System.Drawing.Point(138, 407)
+        Me.NoteBox.Location = New System.Drawing.Point(138, 391)
         Me.NoteBox.MaxLength = 2
         Me.NoteBox.Name = "NoteBox"
         Me.NoteBox.Size = New System.Drawing.Size(34, 22)
@@ -1474,7 +1477,7 @@ Partial Class Importform
         'Label36
         '
         Me.Label36.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label36.Location = New System.Drawing.Point(176, 406)
+        Me.Label36.Location = New System.Drawing.Point(176, 390)
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(70, 24)
         Me.Label36.TabIndex = 138
@@ -1484,7 +1487,7 @@ Partial Class Importform
         'dfNoteBox
         '
         Me.dfNoteBox.BackColor = System.Drawing.Color.White
-        Me.dfNoteBox.Location = New System.Drawing.Point(248, 407)
+        Me.dfNoteBox.Location = New System.Drawing.Point(248, 391)
         Me.dfNoteBox.MaxLength = 50
         Me.dfNoteBox.Name = "dfNoteBox"
         Me.dfNoteBox.Size = New System.Drawing.Size(434, 22)
@@ -1495,7 +1498,7 @@ Partial Class Importform
         'Label47
         '
         Me.Label47.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label47.Location = New System.Drawing.Point(8, 102)
+        Me.Label47.Location = New System.Drawing.Point(8, 98)
         Me.Label47.Name = "Label47"
         Me.Label47.Size = New System.Drawing.Size(164, 22)
         Me.Label47.TabIndex = 139
@@ -1505,7 +1508,7 @@ Partial Class Importform
         'Label48
         '
         Me.Label48.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label48.Location = New System.Drawing.Point(176, 102)
+        Me.Label48.Location = New System.Drawing.Point(176, 98)
         Me.Label48.Name = "Label48"
         Me.Label48.Size = New System.Drawing.Size(162, 22)
         Me.Label48.TabIndex = 140
@@ -1515,7 +1518,7 @@ Partial Class Importform
         'Label42
         '
         Me.Label42.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label42.Location = New System.Drawing.Point(352, 102)
+        Me.Label42.Location = New System.Drawing.Point(352, 98)
         Me.Label42.Name = "Label42"
         Me.Label42.Size = New System.Drawing.Size(164, 22)
         Me.Label42.TabIndex = 141
@@ -1525,7 +1528,7 @@ Partial Class Importform
         'Label43
         '
         Me.Label43.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label43.Location = New System.Drawing.Point(520, 102)
+        Me.Label43.Location = New System.Drawing.Point(520, 98)
         Me.Label43.Name = "Label43"
         Me.Label43.Size = New System.Drawing.Size(162, 22)
         Me.Label43.TabIndex = 142
@@ -1536,7 +1539,7 @@ Partial Class Importform
         '
         Me.stockAddCk.AutoSize = True
         Me.stockAddCk.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.stockAddCk.Location = New System.Drawing.Point(16, 456)
+        Me.stockAddCk.Location = New System.Drawing.Point(16, 438)
         Me.stockAddCk.Name = "stockAddCk"
         Me.stockAddCk.Size = New System.Drawing.Size(170, 20)
         Me.stockAddCk.TabIndex = 39
@@ -1549,7 +1552,7 @@ Partial Class Importform
         '
         Me.minStockCk.AutoSize = True
         Me.minStockCk.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.minStockCk.Location = New System.Drawing.Point(16, 476)
+        Me.minStockCk.Location = New System.Drawing.Point(16, 458)
         Me.minStockCk.Name = "minStockCk"
         Me.minStockCk.Size = New System.Drawing.Size(210, 20)
         Me.minStockCk.TabIndex = 40
@@ -1561,7 +1564,7 @@ Partial Class Importform
         '
         Me.MustHaveCk.AutoSize = True
         Me.MustHaveCk.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.MustHaveCk.Location = New System.Drawing.Point(16, 496)
+        Me.MustHaveCk.Location = New System.Drawing.Point(16, 478)
         Me.MustHaveCk.Name = "MustHaveCk"
         Me.MustHaveCk.Size = New System.Drawing.Size(140, 20)
         Me.MustHaveCk.TabIndex = 41
@@ -1574,7 +1577,7 @@ Partial Class Importform
         '
         Me.HireCk.AutoSize = True
         Me.HireCk.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.HireCk.Location = New System.Drawing.Point(16, 516)
+        Me.HireCk.Location = New System.Drawing.Point(16, 498)
         Me.HireCk.Name = "HireCk"
         Me.HireCk.Size = New System.Drawing.Size(100, 20)
         Me.HireCk.TabIndex = 42
@@ -1586,7 +1589,7 @@ Partial Class Importform
         '
         Me.TempTagCk.AutoSize = True
         Me.TempTagCk.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.TempTagCk.Location = New System.Drawing.Point(16, 536)
+        Me.TempTagCk.Location = New System.Drawing.Point(16, 518)
         Me.TempTagCk.Name = "TempTagCk"
         Me.TempTagCk.Size = New System.Drawing.Size(160, 20)
         Me.TempTagCk.TabIndex = 43
@@ -1597,9 +1600,9 @@ Partial Class Importform
         'Label28
         '
         Me.Label28.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label28.Location = New System.Drawing.Point(8, 436)
+        Me.Label28.Location = New System.Drawing.Point(8, 420)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(330, 126)
+        Me.Label28.Size = New System.Drawing.Size(330, 124)
         Me.Label28.TabIndex = 143
         Me.Label28.Text = "Options for all imported parts"
         Me.Label28.TextAlign = System.Drawing.ContentAlignment.TopLeft
@@ -1608,7 +1611,7 @@ Partial Class Importform
         '
         Me.AskQutCk.AutoSize = True
         Me.AskQutCk.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.AskQutCk.Location = New System.Drawing.Point(360, 456)
+        Me.AskQutCk.Location = New System.Drawing.Point(360, 438)
         Me.AskQutCk.Name = "AskQutCk"
         Me.AskQutCk.Size = New System.Drawing.Size(160, 20)
         Me.AskQutCk.TabIndex = 44
@@ -1620,7 +1623,7 @@ Partial Class Importform
         '
         Me.AskPriceCk.AutoSize = True
         Me.AskPriceCk.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.AskPriceCk.Location = New System.Drawing.Point(360, 476)
+        Me.AskPriceCk.Location = New System.Drawing.Point(360, 458)
         Me.AskPriceCk.Name = "AskPriceCk"
         Me.AskPriceCk.Size = New System.Drawing.Size(130, 20)
         Me.AskPriceCk.TabIndex = 45
@@ -1632,7 +1635,7 @@ Partial Class Importform
         '
         Me.AskDisCk.AutoSize = True
         Me.AskDisCk.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.AskDisCk.Location = New System.Drawing.Point(360, 496)
+        Me.AskDisCk.Location = New System.Drawing.Point(360, 478)
         Me.AskDisCk.Name = "AskDisCk"
         Me.AskDisCk.Size = New System.Drawing.Size(150, 20)
         Me.AskDisCk.TabIndex = 46
@@ -1644,7 +1647,7 @@ Partial Class Importform
         '
         Me.AskCostAtCk.AutoSize = True
         Me.AskCostAtCk.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.AskCostAtCk.Location = New System.Drawing.Point(360, 516)
+        Me.AskCostAtCk.Location = New System.Drawing.Point(360, 498)
         Me.AskCostAtCk.Name = "AskCostAtCk"
         Me.AskCostAtCk.Size = New System.Drawing.Size(140, 20)
         Me.AskCostAtCk.TabIndex = 47
@@ -1656,16 +1659,16 @@ Partial Class Importform
         'Label31
         '
         Me.Label31.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label31.Location = New System.Drawing.Point(352, 436)
+        Me.Label31.Location = New System.Drawing.Point(352, 420)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(196, 104)
+        Me.Label31.Size = New System.Drawing.Size(196, 100)
         Me.Label31.TabIndex = 144
         Me.Label31.Text = "Scan Options"
         Me.Label31.TextAlign = System.Drawing.ContentAlignment.TopLeft
         '
         'Label37
         '
-        Me.Label37.Location = New System.Drawing.Point(352, 544)
+        Me.Label37.Location = New System.Drawing.Point(352, 526)
         Me.Label37.Name = "Label37"
         Me.Label37.Size = New System.Drawing.Size(338, 38)
         Me.Label37.TabIndex = 145
@@ -1692,7 +1695,7 @@ Partial Class Importform
         Me.fieldsList.Location = New System.Drawing.Point(700, 30)
         Me.fieldsList.MultiSelect = False
         Me.fieldsList.Name = "fieldsList"
-        Me.fieldsList.Size = New System.Drawing.Size(276, 410)
+        Me.fieldsList.Size = New System.Drawing.Size(276, 394)
         Me.fieldsList.TabIndex = 48
         Me.fieldsList.Tag = "The fields of the first record in the import file, with their field numbers."
         Me.fieldsList.UseCompatibleStateImageBehavior = False
@@ -1710,7 +1713,7 @@ Partial Class Importform
         Me.GSTCk.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
         Me.GSTCk.Checked = True
         Me.GSTCk.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.GSTCk.Location = New System.Drawing.Point(708, 464)
+        Me.GSTCk.Location = New System.Drawing.Point(708, 448)
         Me.GSTCk.Name = "GSTCk"
         Me.GSTCk.Size = New System.Drawing.Size(230, 20)
         Me.GSTCk.TabIndex = 49
@@ -1722,7 +1725,7 @@ Partial Class Importform
         '
         Me.costTaxCK.AutoSize = True
         Me.costTaxCK.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.costTaxCK.Location = New System.Drawing.Point(708, 484)
+        Me.costTaxCK.Location = New System.Drawing.Point(708, 468)
         Me.costTaxCK.Name = "costTaxCK"
         Me.costTaxCK.Size = New System.Drawing.Size(220, 20)
         Me.costTaxCK.TabIndex = 50
@@ -1735,7 +1738,7 @@ Partial Class Importform
         '
         Me.sellTaxCk.AutoSize = True
         Me.sellTaxCk.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.sellTaxCk.Location = New System.Drawing.Point(708, 504)
+        Me.sellTaxCk.Location = New System.Drawing.Point(708, 488)
         Me.sellTaxCk.Name = "sellTaxCk"
         Me.sellTaxCk.Size = New System.Drawing.Size(230, 20)
         Me.sellTaxCk.TabIndex = 51
@@ -1746,9 +1749,9 @@ Partial Class Importform
         'Label6
         '
         Me.Label6.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.Label6.Location = New System.Drawing.Point(700, 446)
+        Me.Label6.Location = New System.Drawing.Point(700, 430)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(276, 80)
+        Me.Label6.Size = New System.Drawing.Size(276, 78)
         Me.Label6.TabIndex = 147
         Me.Label6.Text = "Tax Options"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.TopLeft
@@ -1759,7 +1762,7 @@ Partial Class Importform
         Me.okbut.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Green
         Me.okbut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Honeydew
         Me.okbut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.okbut.Location = New System.Drawing.Point(700, 532)
+        Me.okbut.Location = New System.Drawing.Point(700, 516)
         Me.okbut.Name = "okbut"
         Me.okbut.Size = New System.Drawing.Size(88, 48)
         Me.okbut.TabIndex = 52
@@ -1773,7 +1776,7 @@ Partial Class Importform
         Me.ImportBut.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Green
         Me.ImportBut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Honeydew
         Me.ImportBut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ImportBut.Location = New System.Drawing.Point(794, 532)
+        Me.ImportBut.Location = New System.Drawing.Point(794, 516)
         Me.ImportBut.Name = "ImportBut"
         Me.ImportBut.Size = New System.Drawing.Size(88, 48)
         Me.ImportBut.TabIndex = 53
@@ -1788,7 +1791,7 @@ Partial Class Importform
         Me.exitbut.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Green
         Me.exitbut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Honeydew
         Me.exitbut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.exitbut.Location = New System.Drawing.Point(888, 532)
+        Me.exitbut.Location = New System.Drawing.Point(888, 516)
         Me.exitbut.Name = "exitbut"
         Me.exitbut.Size = New System.Drawing.Size(88, 48)
         Me.exitbut.TabIndex = 54

@@ -56,6 +56,7 @@ Partial Class docmanform
         '
         'docList
         '
+        Me.docList.BackColor = System.Drawing.Color.White
         Me.docList.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.docList.IntegralHeight = False
         Me.docList.Location = New System.Drawing.Point(12, 32)

@@ -188,7 +188,7 @@ Module priceModule
     End Enum
 
     ' Record lengths; Len() of a structure holding an array of structures is wrong under Mono.
-    Public Const importLN As Integer = 307
+    Public Const importLN As Integer = 315
     Public Const saleLn As Integer = 624
     Public Const custln As Integer = 30
     Public Const catln As Integer = 20
@@ -306,7 +306,7 @@ Module priceModule
     End Sub
 
     Public Sub clearpart(ByRef rec As partrec)
-        Dim blank As Object = rec
+        Dim blank As ValueType = rec
         For Each field As Reflection.FieldInfo In GetType(partrec).GetFields()
             field.SetValue(blank, "")
         Next
