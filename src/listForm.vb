@@ -46,6 +46,10 @@ Partial Public Class listForm
     ' The part editor; its Build button leaves buildtag = 2 to open the part's build list.
     Private Sub showpart()
         partInputForm.ShowDialog()
+        ' Under Mono a dialog that ends by hiding itself leaves the other windows disabled.
+        For Each open As Form In Application.OpenForms
+            open.Enabled = True
+        Next
         resetlist()
         If buildtag = 2 Then
             buildtag = 0
