@@ -358,9 +358,9 @@ Partial Public Class partInputForm
         On Error Resume Next
         imagepath = CurDir() & "\"
         If Trim(NetPath) = "" Then
-            path = CurDir() & "\pictures\"
+            path = CurDir() & "\Pictures\"
         Else
-            path = NetPath & "pictures\"
+            path = NetPath & "Pictures\"
         End If
         MkDir(NetPath + "Pictures")
         docmanform.OpenFileDialog1.InitialDirectory = path

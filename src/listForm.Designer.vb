@@ -185,6 +185,7 @@ Partial Class listForm
         '
         'letterheadCk
         '
+        Me.letterheadCk.Checked = True
         Me.letterheadCk.Location = New System.Drawing.Point(12, 220)
         Me.letterheadCk.Name = "letterheadCk"
         Me.letterheadCk.Size = New System.Drawing.Size(180, 20)
@@ -221,6 +222,7 @@ Partial Class listForm
         '
         'RetailCk
         '
+        Me.RetailCk.Checked = True
         Me.RetailCk.Location = New System.Drawing.Point(12, 308)
         Me.RetailCk.Name = "RetailCk"
         Me.RetailCk.Size = New System.Drawing.Size(180, 20)

@@ -84,13 +84,19 @@ Partial Public Class listForm
         helpbox.Text = sender.tag
     End Sub
 
-    ' Prints partrec0 (doctype 25) or the sticker print list (doctypes.picedit) through a preview
-    ' from which the user prints.
+    ' Prints partrec0 (doctype 25) or the sticker print list (doctypes.picedit): a preview, then
+    ' the printer.
     Public Sub printtype()
         PrintDocument1.DefaultPageSettings.Landscape = (landPort = 1)
-        Using preview As New PrintPreviewDialog
+        Using preview As New PrintPreviewDialog, choose As New PrintDialog
             preview.Document = PrintDocument1
+            preview.ClientSize = New Size(700, 800)
             preview.ShowDialog()
+            ' Mono's preview has no working print button and keeps its own print controller, so the
+            ' printer is offered after it.
+            choose.Document = PrintDocument1
+            PrintDocument1.PrintController = New Printing.StandardPrintController
+            If choose.ShowDialog() = DialogResult.OK Then PrintDocument1.Print()
         End Using
         If doctype = doctypes.picedit Then barcodeForm.setsetings()
     End Sub
