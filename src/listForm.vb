@@ -88,6 +88,7 @@ Partial Public Class listForm
     ' the printer.
     Public Sub printtype()
         PrintDocument1.DefaultPageSettings.Landscape = (landPort = 1)
+        Dim usual As Printing.PrintController = PrintDocument1.PrintController
         Using preview As New PrintPreviewDialog, choose As New PrintDialog
             preview.Document = PrintDocument1
             preview.ClientSize = New Size(700, 800)
@@ -98,6 +99,7 @@ Partial Public Class listForm
             PrintDocument1.PrintController = New Printing.StandardPrintController
             If choose.ShowDialog() = DialogResult.OK Then PrintDocument1.Print()
         End Using
+        PrintDocument1.PrintController = usual
         If doctype = doctypes.picedit Then barcodeForm.setsetings()
     End Sub
 
@@ -115,22 +117,30 @@ Partial Public Class listForm
     End Sub
 
     ' Units are hundredths of an inch. Stickers fill NumColumns across from (stkPageLeft,
-    ' stkPageTop), the first page from row startrow.
+    ' stkPageTop), the first page from row startrow. Mono's printer places text in points while
+    ' it draws lines and pictures in hundredths, so the page is drawn on a picture of it at 200
+    ' dots an inch and the picture is printed.
     Friend Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        If doctype <> doctypes.picedit Then
-            printpart(e)
-            Exit Sub
-        End If
-        Dim rows As Integer = Math.Max(1, CInt(Int((e.PageBounds.Height - stkPageTop) / stkHeight)))
-        Dim slot As Integer = 0
-        If firstpage And startrow > 1 Then slot = (startrow - 1) * NumColumns
-        firstpage = False
-        Do While stickerat <= stickercount And slot < rows * NumColumns
-            printsticker(e.Graphics, barcode0(stickerat), CSng(stkPageLeft + (slot Mod NumColumns) * stkWidth), CSng(stkPageTop + (slot \ NumColumns) * stkHeight))
-            stickerat += 1
-            slot += 1
-        Loop
-        e.HasMorePages = stickerat <= stickercount
+        Using page As New Bitmap(e.PageBounds.Width * 2, e.PageBounds.Height * 2), g As Graphics = Graphics.FromImage(page)
+            page.SetResolution(100, 100)
+            g.Clear(Color.White)
+            g.ScaleTransform(2, 2)
+            If doctype <> doctypes.picedit Then
+                printpart(g, e.MarginBounds)
+            Else
+                Dim rows As Integer = Math.Max(1, CInt(Int((e.PageBounds.Height - stkPageTop) / stkHeight)))
+                Dim slot As Integer = 0
+                If firstpage And startrow > 1 Then slot = (startrow - 1) * NumColumns
+                firstpage = False
+                Do While stickerat <= stickercount And slot < rows * NumColumns
+                    printsticker(g, barcode0(stickerat), CSng(stkPageLeft + (slot Mod NumColumns) * stkWidth), CSng(stkPageTop + (slot \ NumColumns) * stkHeight))
+                    stickerat += 1
+                    slot += 1
+                Loop
+                e.HasMorePages = stickerat <= stickercount
+            End If
+            e.Graphics.DrawImage(page, e.PageBounds.X, e.PageBounds.Y, e.PageBounds.Width, e.PageBounds.Height)
+        End Using
     End Sub
 
     ' One sticker laid out as barcodeForm's preview shows it.
@@ -151,7 +161,7 @@ Partial Public Class listForm
     End Sub
 
     ' One page of partrec0: the heading, the part and the prices whose boxes are ticked.
-    Private Sub printpart(ByVal e As Printing.PrintPageEventArgs)
+    Private Sub printpart(ByVal g As Graphics, ByVal margin As Rectangle)
         Dim lines As New List(Of String)
         For n As Integer = 1 To If(letterheadCk.Checked, 5, 1)
             If Trim(HEAD0(n).textdata0) <> "" Then lines.Add(Trim(HEAD0(n).textdata0))
@@ -166,7 +176,7 @@ Partial Public Class listForm
         If RetailCk.Checked Then lines.Add("Retail Price:  " & Format(Val(partrec0.Retail0), "C"))
         Using font As New Font("Arial", 12)
             For n As Integer = 0 To lines.Count - 1
-                e.Graphics.DrawString(lines(n), font, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + n * 24)
+                g.DrawString(lines(n), font, Brushes.Black, margin.Left, margin.Top + n * 24)
             Next
         End Using
     End Sub
