@@ -36,6 +36,7 @@ Partial Public Class priceform
     End Sub
 
     Private Sub ImportBut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImportBut.Click
+        Importform.FileListBox.Refresh()
         Importform.Show()
         Me.Hide()
     End Sub
