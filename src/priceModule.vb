@@ -255,9 +255,11 @@ Module priceModule
     ' case is taken as that file, as on Windows; a missing file is created under the name given.
     Private Function openrec(ByVal file As String, ByVal reclen As Integer) As Integer
         Dim path As String = NetPath & file
-        For Each found As String In IO.Directory.GetFiles(If(Trim(NetPath) = "", CurDir(), NetPath))
-            If String.Compare(IO.Path.GetFileName(found), file, True) = 0 Then path = found
-        Next
+        If Not IO.File.Exists(path) Then
+            For Each found As String In IO.Directory.GetFiles(If(Trim(NetPath) = "", CurDir(), NetPath))
+                If String.Compare(IO.Path.GetFileName(found), file, True) = 0 Then path = found
+            Next
+        End If
         openrec = FreeFile()
         FileOpen(openrec, path, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, reclen)
     End Function
