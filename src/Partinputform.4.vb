@@ -30,7 +30,6 @@ Partial Public Class partInputForm
             Me.addQutBox.BackColor = Color.White
             addQutBox.Enabled = True
             addQutBox.Text = " "
-            addQutBox.Focus()
             instocklabel.Enabled = True
             If setToQut = 2 Then instocklabel.Text = "Increase Stock By" Else instocklabel.Text = "Change Stock To"
             If CompSetup0.soundoff0 <> "1" Then

@@ -109,4 +109,17 @@ Public Class PartInputFormTests
         Assert.False(form.repLabel.Visible)
     End Sub
 
+    <Fact>
+    Public Sub AddToStockAfterAnotherPartDoesNotMarkItRepeated()
+        form.Show()
+        form.PartBox.Focus()
+        form.Catologbox.Text = "CAT9"
+        form.Hide()
+        partrec0 = part0(2)
+        setToQut = 2
+        form.Show()
+        Assert.Equal("BBB", form.PartBox.Text)
+        Assert.Equal(Color.White, form.PartBox.BackColor)
+    End Sub
+
 End Class
