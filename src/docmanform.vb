@@ -41,7 +41,7 @@ Public Class docmanform
     Private Sub openBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openBut.Click, docList.DoubleClick
         If docList.SelectedIndex < 0 Then Exit Sub
         Try
-            Process.Start(IO.Path.GetFullPath(docfolder() & docList.Text))
+            opendesktop(IO.Path.GetFullPath(docfolder() & docList.Text))
         Catch
             MsgBox("The document " & docList.Text & " could not be opened.", MsgBoxStyle.Information, "Documents")
         End Try

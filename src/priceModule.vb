@@ -413,9 +413,19 @@ Module priceModule
         End Using
     End Sub
 
+    ' Hands a file to the desktop's opener. Under Mono on Linux Process.Start refuses a file that
+    ' is not executable, so there the path goes to xdg-open.
+    Public Sub opendesktop(ByVal path As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & path & """")
+        Else
+            Process.Start(path)
+        End If
+    End Sub
+
     Public Sub loadhelp(ByVal page As String)
         Try
-            Process.Start(IO.Path.Combine(Application.StartupPath, "help", page))
+            opendesktop(IO.Path.Combine(Application.StartupPath, "help", page))
         Catch
             MsgBox("The help page " & page & " could not be opened.", MsgBoxStyle.Information, "Help")
         End Try
