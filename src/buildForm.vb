@@ -6,7 +6,7 @@ Public Class buildForm
     End Function
 
     ' The index in part0 of a part number, matched trimmed and without regard to case, or 0.
-    Private Function findpart(ByVal part As String) As Integer
+    Friend Function findpart(ByVal part As String) As Integer
         For n As Integer = 1 To partarayENDI
             If UCase(Trim(part0(n).partnum0)) = UCase(part) Then Return n
         Next

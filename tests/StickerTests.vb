@@ -121,4 +121,31 @@ Public Class StickerTests
         Run(stickers, "clearBut_Click")
     End Sub
 
+    ' Line n of a part page is drawn 24 hundredths below line n - 1, from the top margin.
+    Private Function Inked(ByVal page As Bitmap, ByVal line As Integer) As Boolean
+        For y As Integer = 100 + line * 24 To 100 + line * 24 + 18
+            For x As Integer = 100 To 400
+                If page.GetPixel(x, y).GetBrightness() < 0.5 Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
+    <Fact>
+    Public Sub PartPageHasTheHeadingAndOnlyTheTickedPrices()
+        HEAD0(1).textdata0 = "Test Shop"
+        partrec0 = part0(1)
+        doctype = 25
+        parts.letterheadCk.Checked = False
+        parts.bulkCk.Checked = False : parts.TradeCk.Checked = False
+        parts.wholesaleCk.Checked = True : parts.RetailCk.Checked = True
+        Dim page As New Bitmap(850, 1100)
+        PrintPage(page)
+        Assert.Equal({True, False, True, True, True, True, True, False}, Enumerable.Range(0, 8).Select(Function(n) Inked(page, n)).ToArray())
+        parts.wholesaleCk.Checked = False
+        PrintPage(page)
+        Assert.False(Inked(page, 6))
+        parts.letterheadCk.Checked = True : parts.RetailCk.Checked = True
+    End Sub
+
 End Class
