@@ -68,8 +68,7 @@ Partial Public Class Importform
                 Enabled = True
                 Exit Sub
             End If
-            ' Missing files must not stop the reset, so Kill errors are skipped. This stays in
-            ' effect until the Sub ends.
+            ' Missing files must not stop the reset, so Kill errors are skipped.
             On Error Resume Next
             Kill(NetPath & FILENAME & ".Pbf")
             Kill(NetPath & FILENAME & taxyear & ".Pbs")
@@ -82,6 +81,8 @@ Partial Public Class Importform
             ' This wildcard removes every build file for this stock file.
             Kill(NetPath & FILENAME & "-*.bld")
         End If
+        ' From here a failed save or an unreadable import file stops the import with a message.
+        On Error GoTo importfail
         countbox.Text = "step 2"
         index = Nothing
         clearpart(partrec0)
@@ -127,6 +128,10 @@ Partial Public Class Importform
         Cursor = Cursors.Default
         priceform.Show()
         Hide()
+        Exit Sub
+importfail:
+        MsgBox("The import stopped: " & Err.Description, MsgBoxStyle.Critical)
+        Enabled = True
 
     End Sub
 

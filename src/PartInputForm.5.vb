@@ -155,10 +155,11 @@ Partial Public Class partInputForm
             SAVEONE(FILENAME + ".Pbf", 0, partrecnum, 1, 416)
         Else
             ' After this call, a partarayENDI of 0 means the save failed. The in-memory arrays are
-            ' then left as they were.
+            ' then left as they were, and nopartnum tells the callers to keep the entered part.
             SaveNewRec(FILENAME + ".Pbf", partarayENDI, partrecnum, 416)
             If partarayENDI = 0 Then
                 MsgBox("There was an error saving reccord file full or bad file", MsgBoxStyle.OkOnly)
+                nopartnum = 1
                 Exit Sub
             End If
             partrec0.recordNum0 = Format(partrecnum, "####0")
@@ -313,7 +314,12 @@ Partial Public Class partInputForm
     Private Sub Printbut1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles printBut1.Click
         mainpanel.Enabled = True
         PrintPanel.Visible = False
+        nopartnum = 0
         okbut_Click(sender, e)
+        If nopartnum = 1 Then
+            nopartnum = 0
+            Exit Sub
+        End If
         PartBox.Focus()
         Me.Hide()
         landPort = 0
@@ -354,7 +360,7 @@ Partial Public Class partInputForm
         ' BROWSER FOR THE IMAGE JPG,JPEG,TIF,BMP,GIF,PNG FILES
         Dim FName, imagepath, path As String
         ' Errors are ignored from here on. These include MkDir when the folder already exists and
-        ' a cancelled dialog.
+        ' a cancelled dialog. Only a failed copy of the picture is reported.
         On Error Resume Next
         imagepath = CurDir() & "\"
         If Trim(NetPath) = "" Then
@@ -378,13 +384,15 @@ Partial Public Class partInputForm
 
         ' A cancelled dialog returns an empty name, and then nothing changes.
         If FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1) = "" Then Exit Sub
-        ' A file already in the pictures folder is only referenced. Any other file is copied in
-        ' under the same name.
-        If Trim(UCase(FName)) = UCase(path + FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)) Then
+        ' A file already in the pictures folder is only referenced, whichever slash each path uses.
+        ' Any other file is copied in under the same name.
+        If Trim(UCase(FName)).Replace("\", "/") = UCase(path + FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)).Replace("\", "/") Then
             Rub = FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)
         Else
             Rub = FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)
+            Err.Clear()
             FileCopy(FName, path + Rub)
+            If Err.Number <> 0 Then MsgBox("The picture could not be copied to " & path, MsgBoxStyle.Critical) : Exit Sub
         End If
         PictureBox.Text = Trim(Rub)
         PictureBox.Focus()

@@ -381,7 +381,7 @@ Partial Public Class partInputForm
     End Sub
 
 
-    Private Sub exitPrnBut_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles exitPrnBut.MouseLeave, exitPrnBut.Enter, printBut1.Enter, printBut1.MouseEnter, letterheadCk.Enter, letterheadCk.MouseEnter, wholesaleCk.Enter, wholesaleCk.MouseEnter, RetailCk.Enter, RetailCk.MouseEnter, TradeCk.Enter, TradeCk.MouseEnter, bulkCk.Enter, bulkCk.MouseEnter
+    Private Sub exitPrnBut_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles exitPrnBut.MouseEnter, exitPrnBut.Enter, printBut1.Enter, printBut1.MouseEnter, letterheadCk.Enter, letterheadCk.MouseEnter, wholesaleCk.Enter, wholesaleCk.MouseEnter, RetailCk.Enter, RetailCk.MouseEnter, TradeCk.Enter, TradeCk.MouseEnter, bulkCk.Enter, bulkCk.MouseEnter
         helpbox.Text = sender.tag
     End Sub
 

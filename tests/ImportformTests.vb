@@ -40,6 +40,23 @@ Public Class ImportformTests
     End Sub
 
     <Fact>
+    Public Sub ImportOverAStockFileFromAMissingFileStopsWithTheFormOpen()
+        Dim folder As String = NewDataFolder()
+        WriteStock("AAA")
+        Dim form As Importform = BlankImportform()
+        form.bwNameBox.Text = "Stock" : form.FieldsBox.Text = "4" : form.FromFileBox.Text = folder & "gone.csv"
+        form.PartBox.Text = "1" : form.Desbox.Text = "2" : form.Catologbox.Text = "3"
+        form.buyBox.Text = "4" : form.Pricebox.Text = "4"
+        form.Show()
+        Using AnswerMessageBoxes()
+            Run(form, "ImportBut_Click")
+        End Using
+        Assert.True(form.Visible)
+        Assert.True(form.Enabled)
+        form.Hide()
+    End Sub
+
+    <Fact>
     Public Sub MakeImportrecTakesColumnsOverDefaultsAndAppliesTaxAndFloors()
         NewDataFolder()
         Dim form As Importform = BlankImportform()

@@ -54,6 +54,51 @@ Public Class PartInputFormTests
     End Sub
 
     <Fact>
+    Public Sub OkAndNextKeepsTheEnteredPartWhenTheStockFileCannotBeWritten()
+        form.Show()
+        Run(form, "OkNextBut_Click", form.OkNextBut)
+        form.PartBox.Text = "CCC"
+        IO.Directory.Delete(folder, True)
+        Using AnswerMessageBoxes()
+            Run(form, "OkNextBut_Click", form.OkNextBut)
+        End Using
+        Assert.Equal("CCC", form.PartBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub APictureChosenInThePicturesFolderIsReferencedAndKept()
+        form.Show()
+        IO.Directory.CreateDirectory(folder & "Pictures")
+        Dim picture As String = folder & "Pictures/saw.png"
+        Using image As New Bitmap(4, 4)
+            image.Save(picture, Imaging.ImageFormat.Png)
+        End Using
+        Dim size As Long = New IO.FileInfo(picture).Length
+        ' Types the name into the open file dialog and presses Open, as a user does.
+        Using answer As New Timer With {.Interval = 50}
+            AddHandler answer.Tick, Sub()
+                                        For Each dialog As Form In Application.OpenForms
+                                            Dim boxes As New List(Of Control) From {dialog}
+                                            For n As Integer = 0 To Integer.MaxValue
+                                                If n = boxes.Count Then Exit For
+                                                boxes.AddRange(boxes(n).Controls.Cast(Of Control))
+                                            Next
+                                            Dim name As Control = boxes.Find(Function(box) TypeOf box Is ComboBox AndAlso CType(box, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)
+                                            If name Is Nothing Then Continue For
+                                            name.Text = picture
+                                            CType(boxes.Find(Function(box) TypeOf box Is Button AndAlso box.Text = "Open"), Button).PerformClick()
+                                        Next
+                                    End Sub
+            answer.Start()
+            Using AnswerMessageBoxes()
+                Run(form, "PictBut_Click", form.PictBut)
+            End Using
+        End Using
+        Assert.Equal("saw.png", form.PictureBox.Text)
+        Assert.Equal(size, New IO.FileInfo(picture).Length)
+    End Sub
+
+    <Fact>
     Public Sub MarkupsSellsAndTaxesMoveTogetherInBothTaxModes()
         form.Show()
         form.Pricebox.Text = "100" : form.Taxbox.Text = "10" : form.WSalePerBox.Text = "20"

@@ -49,6 +49,22 @@ Friend Module TestSupport
         Next
     End Sub
 
+    ' Answers each message box as it opens with its Yes or OK button, from a timer that ticks in
+    ' the box's own modal loop. Dispose the timer to stop.
+    Public Function AnswerMessageBoxes() As Timer
+        Dim answer As New Timer With {.Interval = 50}
+        AddHandler answer.Tick, Sub()
+                                    For Each box As Form In Application.OpenForms
+                                        If box.GetType().Name <> "MessageBoxForm" Then Continue For
+                                        For Each button As Control In box.Controls
+                                            If TypeOf button Is Button AndAlso (button.Text = "Yes" Or button.Text = "OK") Then CType(button, Button).PerformClick() : Exit Sub
+                                        Next
+                                    Next
+                                End Sub
+        answer.Start()
+        Return answer
+    End Function
+
     Public Function ReadPart(ByVal recnum As Integer) As partrec
         loadone("Stock.Pbf", 0, recnum, 1, 416)
         Return partrec0
