@@ -6,14 +6,9 @@ Public Class ImportformTests
         form.costTaxCK.Checked = False
         form.sellTaxCk.Checked = False
         form.GSTCk.Checked = True
-        Dim boxes As New Stack(Of Control)(New Control() {form})
-        Do While boxes.Count > 0
-            Dim box As Control = boxes.Pop()
+        For Each box As Control In AllControls(form)
             If TypeOf box Is TextBox Then box.Text = ""
-            For Each inner As Control In box.Controls
-                boxes.Push(inner)
-            Next
-        Loop
+        Next
         Return form
     End Function
 
@@ -48,7 +43,7 @@ Public Class ImportformTests
         form.PartBox.Text = "1" : form.Desbox.Text = "2" : form.Catologbox.Text = "3"
         form.buyBox.Text = "4" : form.Pricebox.Text = "4"
         form.Show()
-        Using AnswerMessageBoxes()
+        Using AnswerDialogs()
             Run(form, "ImportBut_Click")
         End Using
         Assert.True(form.Visible)

@@ -59,7 +59,7 @@ Public Class PartInputFormTests
         Run(form, "OkNextBut_Click", form.OkNextBut)
         form.PartBox.Text = "CCC"
         IO.Directory.Delete(folder, True)
-        Using AnswerMessageBoxes()
+        Using AnswerDialogs()
             Run(form, "OkNextBut_Click", form.OkNextBut)
         End Using
         Assert.Equal("CCC", form.PartBox.Text)
@@ -74,25 +74,8 @@ Public Class PartInputFormTests
             image.Save(picture, Imaging.ImageFormat.Png)
         End Using
         Dim size As Long = New IO.FileInfo(picture).Length
-        ' Types the name into the open file dialog and presses Open, as a user does.
-        Using answer As New Timer With {.Interval = 50}
-            AddHandler answer.Tick, Sub()
-                                        For Each dialog As Form In Application.OpenForms
-                                            Dim boxes As New List(Of Control) From {dialog}
-                                            For n As Integer = 0 To Integer.MaxValue
-                                                If n = boxes.Count Then Exit For
-                                                boxes.AddRange(boxes(n).Controls.Cast(Of Control))
-                                            Next
-                                            Dim name As Control = boxes.Find(Function(box) TypeOf box Is ComboBox AndAlso CType(box, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)
-                                            If name Is Nothing Then Continue For
-                                            name.Text = picture
-                                            CType(boxes.Find(Function(box) TypeOf box Is Button AndAlso box.Text = "Open"), Button).PerformClick()
-                                        Next
-                                    End Sub
-            answer.Start()
-            Using AnswerMessageBoxes()
-                Run(form, "PictBut_Click", form.PictBut)
-            End Using
+        Using AnswerDialogs(picture)
+            Run(form, "PictBut_Click", form.PictBut)
         End Using
         Assert.Equal("saw.png", form.PictureBox.Text)
         Assert.Equal(size, New IO.FileInfo(picture).Length)

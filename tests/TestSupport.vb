@@ -49,16 +49,34 @@ Friend Module TestSupport
         Next
     End Sub
 
-    ' Answers each message box as it opens with its Yes or OK button, from a timer that ticks in
-    ' the box's own modal loop. Dispose the timer to stop.
-    Public Function AnswerMessageBoxes() As Timer
+    ' A control and every control inside it.
+    Public Function AllControls(ByVal root As Control) As List(Of Control)
+        Dim boxes As New List(Of Control) From {root}
+        Dim n As Integer = 0
+        Do While n < boxes.Count
+            boxes.AddRange(boxes(n).Controls.Cast(Of Control))
+            n += 1
+        Loop
+        Return boxes
+    End Function
+
+    ' Answers each dialog as it opens, from a timer that ticks in the dialog's own modal loop: a
+    ' message box with its Yes or OK button, a file dialog by typing fileName and pressing Open.
+    ' Dispose the timer to stop.
+    Public Function AnswerDialogs(Optional ByVal fileName As String = Nothing) As Timer
         Dim answer As New Timer With {.Interval = 50}
         AddHandler answer.Tick, Sub()
-                                    For Each box As Form In Application.OpenForms
-                                        If box.GetType().Name <> "MessageBoxForm" Then Continue For
-                                        For Each button As Control In box.Controls
-                                            If TypeOf button Is Button AndAlso (button.Text = "Yes" Or button.Text = "OK") Then CType(button, Button).PerformClick() : Exit Sub
-                                        Next
+                                    For Each dialog As Form In Application.OpenForms
+                                        Dim boxes As List(Of Control) = AllControls(dialog)
+                                        Dim press As String() = {"Yes", "OK"}
+                                        If dialog.GetType().Name = "DialogForm" And fileName IsNot Nothing Then
+                                            boxes.Find(Function(box) TypeOf box Is ComboBox AndAlso CType(box, ComboBox).DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                                            press = {"Open"}
+                                        ElseIf dialog.GetType().Name <> "MessageBoxForm" Then
+                                            Continue For
+                                        End If
+                                        CType(boxes.Find(Function(box) TypeOf box Is Button AndAlso press.Contains(box.Text)), Button).PerformClick()
+                                        Exit Sub
                                     Next
                                 End Sub
         answer.Start()
