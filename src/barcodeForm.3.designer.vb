@@ -1,4 +1,0 @@
-Partial Class barcodeForm
-    Inherits System.Windows.Forms.Form
-
-End Class
