@@ -79,7 +79,7 @@ Partial Class Importform
         Me.PartBox = New System.Windows.Forms.TextBox
         Me.Label7 = New System.Windows.Forms.Label
         Me.Catologbox = New System.Windows.Forms.TextBox
-        Me.banklabel = New System.Windows.Forms.Label
+        Me.desLabel = New System.Windows.Forms.Label
         Me.Desbox = New System.Windows.Forms.TextBox
         Me.Label11 = New System.Windows.Forms.Label
         Me.GroupBox = New System.Windows.Forms.TextBox
@@ -149,7 +149,7 @@ Partial Class Importform
         Me.listCatBut = New System.Windows.Forms.Button
         Me.Label18 = New System.Windows.Forms.Label
         Me.PictureBox = New System.Windows.Forms.TextBox
-        Me.DepRemitLabel = New System.Windows.Forms.Label
+        Me.noteLabel = New System.Windows.Forms.Label
         Me.NoteBox = New System.Windows.Forms.TextBox
         Me.Label36 = New System.Windows.Forms.Label
         Me.dfNoteBox = New System.Windows.Forms.TextBox
@@ -408,7 +408,7 @@ Partial Class Importform
         Me.mainpanel.Controls.Add(Me.exitbut)
         Me.mainpanel.Controls.Add(Me.Label1)
         Me.mainpanel.Controls.Add(Me.Label7)
-        Me.mainpanel.Controls.Add(Me.banklabel)
+        Me.mainpanel.Controls.Add(Me.desLabel)
         Me.mainpanel.Controls.Add(Me.Label11)
         Me.mainpanel.Controls.Add(Me.Label39)
         Me.mainpanel.Controls.Add(Me.Label35)
@@ -442,7 +442,7 @@ Partial Class Importform
         Me.mainpanel.Controls.Add(Me.Label19)
         Me.mainpanel.Controls.Add(Me.Label45)
         Me.mainpanel.Controls.Add(Me.Label18)
-        Me.mainpanel.Controls.Add(Me.DepRemitLabel)
+        Me.mainpanel.Controls.Add(Me.noteLabel)
         Me.mainpanel.Controls.Add(Me.Label36)
         Me.mainpanel.Controls.Add(Me.Label47)
         Me.mainpanel.Controls.Add(Me.Label48)
@@ -688,15 +688,15 @@ Partial Class Importform
             "This field must be entered."
         Me.Catologbox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'banklabel
+        'desLabel
         '
-        Me.banklabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.banklabel.Location = New System.Drawing.Point(8, 170)
-        Me.banklabel.Name = "banklabel"
-        Me.banklabel.Size = New System.Drawing.Size(128, 24)
-        Me.banklabel.TabIndex = 103
-        Me.banklabel.Text = "Description"
-        Me.banklabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.desLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
+        Me.desLabel.Location = New System.Drawing.Point(8, 170)
+        Me.desLabel.Name = "desLabel"
+        Me.desLabel.Size = New System.Drawing.Size(128, 24)
+        Me.desLabel.TabIndex = 103
+        Me.desLabel.Text = "Description"
+        Me.desLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Desbox
         '
@@ -1452,15 +1452,15 @@ Partial Class Importform
             "for no picture."
         Me.PictureBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'DepRemitLabel
+        'noteLabel
         '
-        Me.DepRemitLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.DepRemitLabel.Location = New System.Drawing.Point(8, 390)
-        Me.DepRemitLabel.Name = "DepRemitLabel"
-        Me.DepRemitLabel.Size = New System.Drawing.Size(128, 24)
-        Me.DepRemitLabel.TabIndex = 137
-        Me.DepRemitLabel.Text = "Notes"
-        Me.DepRemitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.noteLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
+        Me.noteLabel.Location = New System.Drawing.Point(8, 390)
+        Me.noteLabel.Name = "noteLabel"
+        Me.noteLabel.Size = New System.Drawing.Size(128, 24)
+        Me.noteLabel.TabIndex = 137
+        Me.noteLabel.Text = "Notes"
+        Me.noteLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'NoteBox
         '

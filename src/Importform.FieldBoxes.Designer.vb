@@ -8,7 +8,7 @@ Partial Class Importform
     Friend WithEvents GroupBox As System.Windows.Forms.TextBox
     Friend WithEvents okbut As System.Windows.Forms.Button
     Friend WithEvents Label22 As System.Windows.Forms.Label
-    Friend WithEvents DepRemitLabel As System.Windows.Forms.Label
+    Friend WithEvents noteLabel As System.Windows.Forms.Label
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Catbox As System.Windows.Forms.TextBox
     Friend WithEvents Label18 As System.Windows.Forms.Label
@@ -18,7 +18,7 @@ Partial Class Importform
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Normbox As System.Windows.Forms.TextBox
     Friend WithEvents Stockbox As System.Windows.Forms.TextBox
-    Friend WithEvents banklabel As System.Windows.Forms.Label
+    Friend WithEvents desLabel As System.Windows.Forms.Label
     Friend WithEvents Desbox As System.Windows.Forms.TextBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Taxbox As System.Windows.Forms.TextBox

@@ -59,8 +59,8 @@ Partial Public Class Importform
         countbox.Text = "0"
 
         FILENAME = BCaseF(Trim(bwNameBox.Text))
-        Dim index As System.IO.FileInfo = New System.IO.FileInfo(NetPath & FILENAME & ".Pbf")
-        If index.Exists Then
+        Dim stockfileinfo As System.IO.FileInfo = New System.IO.FileInfo(NetPath & FILENAME & ".Pbf")
+        If stockfileinfo.Exists Then
             countbox.Text = "step 1"
             ' DefaultButton2 makes No the default, so pressing Enter does not delete.
             If MsgBox("You are about to Delete the Current [ " & FILENAME & " ] Stock file" & vbCr & "As well as Build and Sales files!" & vbCr & _
@@ -84,7 +84,7 @@ Partial Public Class Importform
         ' From here a failed save or an unreadable import file stops the import with a message.
         On Error GoTo importfail
         countbox.Text = "step 2"
-        index = Nothing
+        stockfileinfo = Nothing
         clearpart(partrec0)
         countbox.Text = "step 3"
         partrecnum = 1

@@ -257,14 +257,14 @@ Partial Public Class Importform
         End If
 
 
-        ' j1 counts calls across rows and is never reset per import. On every 50th row the label
-        ' shows the record number, and DoEvents lets the form repaint. DoEvents can also run other
-        ' queued event handlers on this form in the middle of an import.
-        j1 = j1 + 1
-        If j1 = 50 Then
+        ' rowsSinceShown counts calls across rows and is never reset per import. On every 50th row
+        ' the label shows the record number, and DoEvents lets the form repaint. DoEvents can also
+        ' run other queued event handlers on this form in the middle of an import.
+        rowsSinceShown = rowsSinceShown + 1
+        If rowsSinceShown = 50 Then
             countbox.Text = rcnum.ToString
             System.Windows.Forms.Application.DoEvents()
-            j1 = 0
+            rowsSinceShown = 0
         End If
 
     End Sub

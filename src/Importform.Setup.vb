@@ -467,17 +467,17 @@ Partial Public Class Importform
     End Sub
     Private Sub bwNameBox_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles bwNameBox.Leave
 
-        Rub = UCase(Trim(bwNameBox.Text))
+        bareName = UCase(Trim(bwNameBox.Text))
 
-        If Rub = "" Then Exit Sub
+        If bareName = "" Then Exit Sub
 
-        For I = 1 To Len(Rub)
+        For I = 1 To Len(bareName)
             ' The name is upper-cased first, so lowercase letters pass. Only A-Z, 0-9, "-" and "_"
             ' are allowed. "Supp_1" is accepted, but "my list" stops at the space.
-            If Mid(Rub, I, 1) < "A" Or Mid(Rub, I, 1) > "Z" Then
-                If Mid(Rub, I, 1) < "0" Or Mid(Rub, I, 1) > "9" Then
+            If Mid(bareName, I, 1) < "A" Or Mid(bareName, I, 1) > "Z" Then
+                If Mid(bareName, I, 1) < "0" Or Mid(bareName, I, 1) > "9" Then
 
-                    If Not Mid(Rub, I, 1) = "-" And Not Mid(Rub, I, 1) = "_" Then
+                    If Not Mid(bareName, I, 1) = "-" And Not Mid(bareName, I, 1) = "_" Then
                         MsgBox("This File Name has Punchuation or Spaces in it, please remove in new file name!", 16, "BAD FILE NAME")
                         Beep()
                         ' Focus goes back to the name box at the first bad character, so the rest

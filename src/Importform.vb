@@ -19,7 +19,7 @@ Partial Public Class Importform
     Private myDocumentsPath As String = " "
     Private newfile As String
     Private delimit As Integer = 44
-    Private j1 As Integer
+    Private rowsSinceShown As Integer
 
     ''' <summary>
     ''' Every control field below stays Nothing until InitializeComponent runs, so code that touches

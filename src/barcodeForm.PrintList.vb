@@ -8,7 +8,7 @@ Partial Public Class barcodeForm
     Inherits System.Windows.Forms.Form
 
     Private Sub addseqBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addseqBut.Click
-        Dim seqnum As Decimal, soundtemp As SoundPlayer
+        Dim seqnum As Decimal, sound As SoundPlayer
         amountBox.Focus()
         ' Val gives 0 for non-numeric text, so such input passes this check and is rejected by the
         ' next one.
@@ -32,8 +32,8 @@ Partial Public Class barcodeForm
             ReDim barcode0(1000)
         End If
         If CompSetup0.soundoff0 <> "1" Then
-            soundtemp = New SoundPlayer("posdone.wav")
-            soundtemp.Play()
+            sound = New SoundPlayer("posdone.wav")
+            sound.Play()
         End If
         For I = 1 To Val(seqcountbox.Text)
             stickercount += 1
@@ -61,7 +61,7 @@ Partial Public Class barcodeForm
     End Sub
     Private Sub AddToPrintBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddToPrintBut.Click
 
-        Dim lor As SoundPlayer
+        Dim sound As SoundPlayer
         ' Focus moves here before the box turns yellow at the end, because amountBox_Enter resets
         ' it to white.
         amountBox.Focus()
@@ -77,8 +77,8 @@ Partial Public Class barcodeForm
 
         End If
         If CompSetup0.soundoff0 <> "1" Then
-            lor = New SoundPlayer("posdone.wav")
-            lor.Play()
+            sound = New SoundPlayer("posdone.wav")
+            sound.Play()
         End If
         If stickercount = 0 Then
             ' Same as the sequential path: resize only when empty, since slots run 1 to 1000.

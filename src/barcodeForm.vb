@@ -27,7 +27,7 @@ Partial Public Class barcodeForm
         Dim superfile As String = "StkSetup" & computer & ".fil"
         Dim branchnum As Integer = 0
         Dim section As Integer = 1
-        loadone(superfile, branchnum, section, vartyp.str_type, compsetupln)
+        loadone(superfile, branchnum, section, rectypes.compsetup, compsetupln)
         settingsLoaded = 1
         Dim tempval As Double
         tempval = Val(CompSetup0.barcodeType0)
@@ -240,7 +240,7 @@ Partial Public Class barcodeForm
         Dim superfile As String = "StkSetup" & computer & ".fil"
         Dim branchnum As Integer = 0
         Dim section As Integer = 1
-        saveone(superfile, branchnum, section, vartyp.str_type, compsetupln)
+        saveone(superfile, branchnum, section, rectypes.compsetup, compsetupln)
     End Sub
 
     Private Sub ComboBox_Symbology_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Symbology.SelectedIndexChanged
@@ -293,7 +293,7 @@ Partial Public Class barcodeForm
 
     Private Sub PrintBut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintBut.Click
         landPort = 0
-        doctype = doctypes.picedit
+        doctype = doctypes.stickerlist
         ' The start row is read once and the box is reset to 1 for the next print.
         startrow = Val(StartRowBox.Text)
         StartRowBox.Text = "1"

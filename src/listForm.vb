@@ -84,7 +84,7 @@ Partial Public Class listForm
         helpbox.Text = sender.tag
     End Sub
 
-    ' Prints partrec0 (doctype 25) or the sticker print list (doctypes.picedit): a preview, then
+    ' Prints partrec0 (doctype 25) or the sticker print list (doctypes.stickerlist): a preview, then
     ' the printer.
     Public Sub printtype()
         PrintDocument1.DefaultPageSettings.Landscape = (landPort = 1)
@@ -100,7 +100,7 @@ Partial Public Class listForm
             If choose.ShowDialog() = DialogResult.OK Then PrintDocument1.Print()
         End Using
         PrintDocument1.PrintController = usual
-        If doctype = doctypes.picedit Then barcodeForm.setsetings()
+        If doctype = doctypes.stickerlist Then barcodeForm.setsetings()
     End Sub
 
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
@@ -110,7 +110,7 @@ Partial Public Class listForm
 
     ' A print of the sticker list, not its preview, empties the list.
     Private Sub PrintDocument1_EndPrint(ByVal sender As Object, ByVal e As Printing.PrintEventArgs) Handles PrintDocument1.EndPrint
-        If doctype = doctypes.picedit And Not PrintDocument1.PrintController.IsPreview Then
+        If doctype = doctypes.stickerlist And Not PrintDocument1.PrintController.IsPreview Then
             stickercount = 0
             ReDim barcode0(0)
         End If
@@ -125,7 +125,7 @@ Partial Public Class listForm
             page.SetResolution(100, 100)
             g.Clear(Color.White)
             g.ScaleTransform(2, 2)
-            If doctype <> doctypes.picedit Then
+            If doctype <> doctypes.stickerlist Then
                 printpart(g, e.MarginBounds)
             Else
                 Dim rows As Integer = Math.Max(1, CInt(Int((e.PageBounds.Height - stkPageTop) / stkHeight)))

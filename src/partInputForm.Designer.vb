@@ -11,7 +11,7 @@ Partial Class partInputForm
         Me.PartBox = New System.Windows.Forms.TextBox
         Me.Label22 = New System.Windows.Forms.Label
         Me.Label12 = New System.Windows.Forms.Label
-        Me.banklabel = New System.Windows.Forms.Label
+        Me.desLabel = New System.Windows.Forms.Label
         Me.Desbox = New System.Windows.Forms.TextBox
         Me.Label10 = New System.Windows.Forms.Label
         Me.Taxbox = New System.Windows.Forms.TextBox
@@ -25,7 +25,7 @@ Partial Class partInputForm
         Me.Label19 = New System.Windows.Forms.Label
         Me.Catbox = New System.Windows.Forms.TextBox
         Me.Label18 = New System.Windows.Forms.Label
-        Me.DepRemitLabel = New System.Windows.Forms.Label
+        Me.noteLabel = New System.Windows.Forms.Label
         Me.Label15 = New System.Windows.Forms.Label
         Me.supplierbox = New System.Windows.Forms.TextBox
         Me.Label14 = New System.Windows.Forms.Label
@@ -188,20 +188,20 @@ Partial Class partInputForm
         Me.Label12.Text = "In Stock Now"
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'banklabel
+        'desLabel
         '
-        Me.banklabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.banklabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.banklabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.banklabel.Location = New System.Drawing.Point(10, 81)
-        Me.banklabel.Margin = New System.Windows.Forms.Padding(3)
-        Me.banklabel.Name = "banklabel"
-        Me.banklabel.Padding = New System.Windows.Forms.Padding(5, 3, 0, 3)
-        Me.banklabel.Size = New System.Drawing.Size(116, 22)
-        Me.banklabel.TabIndex = 19
-        Me.banklabel.Tag = ""
-        Me.banklabel.Text = "Description"
-        Me.banklabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.desLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
+        Me.desLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.desLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.desLabel.Location = New System.Drawing.Point(10, 81)
+        Me.desLabel.Margin = New System.Windows.Forms.Padding(3)
+        Me.desLabel.Name = "desLabel"
+        Me.desLabel.Padding = New System.Windows.Forms.Padding(5, 3, 0, 3)
+        Me.desLabel.Size = New System.Drawing.Size(116, 22)
+        Me.desLabel.TabIndex = 19
+        Me.desLabel.Tag = ""
+        Me.desLabel.Text = "Description"
+        Me.desLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Desbox
         '
@@ -385,20 +385,20 @@ Partial Class partInputForm
         Me.Label18.Text = "Picture Name"
         Me.Label18.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'DepRemitLabel
+        'noteLabel
         '
-        Me.DepRemitLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
-        Me.DepRemitLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DepRemitLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.DepRemitLabel.Location = New System.Drawing.Point(10, 536)
-        Me.DepRemitLabel.Margin = New System.Windows.Forms.Padding(3)
-        Me.DepRemitLabel.Name = "DepRemitLabel"
-        Me.DepRemitLabel.Padding = New System.Windows.Forms.Padding(5, 3, 5, 3)
-        Me.DepRemitLabel.Size = New System.Drawing.Size(116, 21)
-        Me.DepRemitLabel.TabIndex = 39
-        Me.DepRemitLabel.Tag = ""
-        Me.DepRemitLabel.Text = "Notes"
-        Me.DepRemitLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.noteLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(165, Byte), Integer))
+        Me.noteLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.noteLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.noteLabel.Location = New System.Drawing.Point(10, 536)
+        Me.noteLabel.Margin = New System.Windows.Forms.Padding(3)
+        Me.noteLabel.Name = "noteLabel"
+        Me.noteLabel.Padding = New System.Windows.Forms.Padding(5, 3, 5, 3)
+        Me.noteLabel.Size = New System.Drawing.Size(116, 21)
+        Me.noteLabel.TabIndex = 39
+        Me.noteLabel.Tag = ""
+        Me.noteLabel.Text = "Notes"
+        Me.noteLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'Label15
         '
@@ -562,7 +562,7 @@ Partial Class partInputForm
         Me.mainpanel.Controls.Add(Me.okbut)
         Me.mainpanel.Controls.Add(Me.Docbut)
         Me.mainpanel.Controls.Add(Me.Label22)
-        Me.mainpanel.Controls.Add(Me.DepRemitLabel)
+        Me.mainpanel.Controls.Add(Me.noteLabel)
         Me.mainpanel.Controls.Add(Me.Label19)
         Me.mainpanel.Controls.Add(Me.Catbox)
         Me.mainpanel.Controls.Add(Me.Label18)
@@ -572,7 +572,7 @@ Partial Class partInputForm
         Me.mainpanel.Controls.Add(Me.Label13)
         Me.mainpanel.Controls.Add(Me.Normbox)
         Me.mainpanel.Controls.Add(Me.Stockbox)
-        Me.mainpanel.Controls.Add(Me.banklabel)
+        Me.mainpanel.Controls.Add(Me.desLabel)
         Me.mainpanel.Controls.Add(Me.Desbox)
         Me.mainpanel.Controls.Add(Me.Label10)
         Me.mainpanel.Controls.Add(Me.Taxbox)

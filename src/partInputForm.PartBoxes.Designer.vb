@@ -15,7 +15,7 @@ Partial Class partInputForm
     Friend WithEvents Docbut As System.Windows.Forms.Button
     Friend WithEvents Printbut As System.Windows.Forms.Button
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents banklabel As System.Windows.Forms.Label
+    Friend WithEvents desLabel As System.Windows.Forms.Label
     Friend WithEvents Desbox As System.Windows.Forms.TextBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Taxbox As System.Windows.Forms.TextBox
@@ -31,7 +31,7 @@ Partial Class partInputForm
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Catbox As System.Windows.Forms.TextBox
     Friend WithEvents Label18 As System.Windows.Forms.Label
-    Friend WithEvents DepRemitLabel As System.Windows.Forms.Label
+    Friend WithEvents noteLabel As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents supplierbox As System.Windows.Forms.TextBox
     Friend WithEvents Label14 As System.Windows.Forms.Label

@@ -40,27 +40,27 @@ Partial Public Class partInputForm
         End If
 
 
-        ' Ticking GST gives tax0 = 0 and unticking gives 1. Every price handler works this out the
+        ' Ticking GST gives taxA = 0 and unticking gives 1. Every price handler works this out the
         ' same way, so the box must mean the same thing to all of them.
-        Dim tax0 As Decimal
+        Dim taxA As Decimal
         If GSTCk.Checked = True Then
-            tax0 = 0.0
+            taxA = 0.0
         Else
-            tax0 = 1.0
+            taxA = 1.0
         End If
 
 
         'update percentages
-        WSalePerBox.Text = Format(GetMarkupF(Val(Pricebox.Text), Val(WSalebox.Text), Val(Taxbox.Text), tax0), "0.00####")
-        BulkPerBox.Text = Format(GetMarkupF(Val(Pricebox.Text), Val(bulkBox.Text), Val(Taxbox.Text), tax0), "0.00####")
-        TradePerBox.Text = Format(GetMarkupF(Val(Pricebox.Text), Val(Tradebox.Text), Val(Taxbox.Text), tax0), "0.00####")
-        RetailPerBox.Text = Format(GetMarkupF(Val(Pricebox.Text), Val(Retailbox.Text), Val(Taxbox.Text), tax0), "0.00####")
+        WSalePerBox.Text = Format(GetMarkupF(Val(Pricebox.Text), Val(WSalebox.Text), Val(Taxbox.Text), taxA), "0.00####")
+        BulkPerBox.Text = Format(GetMarkupF(Val(Pricebox.Text), Val(bulkBox.Text), Val(Taxbox.Text), taxA), "0.00####")
+        TradePerBox.Text = Format(GetMarkupF(Val(Pricebox.Text), Val(Tradebox.Text), Val(Taxbox.Text), taxA), "0.00####")
+        RetailPerBox.Text = Format(GetMarkupF(Val(Pricebox.Text), Val(Retailbox.Text), Val(Taxbox.Text), taxA), "0.00####")
 
         'update taxes
-        Taxwbox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(WSalebox.Text), Val(Taxbox.Text), tax0), "0.00")
-        TaxBBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(bulkBox.Text), Val(Taxbox.Text), tax0), "0.00")
-        TaxTBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(Tradebox.Text), Val(Taxbox.Text), tax0), "0.00")
-        TaxRBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(Retailbox.Text), Val(Taxbox.Text), tax0), "0.00")
+        Taxwbox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(WSalebox.Text), Val(Taxbox.Text), taxA), "0.00")
+        TaxBBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(bulkBox.Text), Val(Taxbox.Text), taxA), "0.00")
+        TaxTBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(Tradebox.Text), Val(Taxbox.Text), taxA), "0.00")
+        TaxRBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(Retailbox.Text), Val(Taxbox.Text), taxA), "0.00")
 
         'put all sells and costs into same format
         WSalebox.Text = Format(Val(WSalebox.Text), "0.00##")
@@ -82,52 +82,52 @@ Partial Public Class partInputForm
 
     Private Sub Taxbox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Taxbox.Leave
 
-        Dim tax0 As Decimal
+        Dim taxA As Decimal
 
         If GSTCk.Checked = True Then
-            tax0 = 0.0
+            taxA = 0.0
         Else
-            tax0 = 1.0
+            taxA = 1.0
         End If
 
-        Dim cm, tax As Decimal
+        Dim oldTaxAmount, tax As Decimal
 
         'same for wholesale
-        cm = GetTaxF(Val(Pricebox.Text), Val(WSalebox.Text), OLDTAX, tax0)
-        If tax0 = 0 Then
-            tax = (Val(WSalebox.Text) - cm) * (Val(Taxbox.Text) / 100)
+        oldTaxAmount = GetTaxF(Val(Pricebox.Text), Val(WSalebox.Text), OLDTAX, taxA)
+        If taxA = 0 Then
+            tax = (Val(WSalebox.Text) - oldTaxAmount) * (Val(Taxbox.Text) / 100)
         Else
             tax = (Val(Pricebox.Text) * (Val(Taxbox.Text) / 100))
         End If
 
-        WSalebox.Text = Format(Val(WSalebox.Text) - cm + tax, "0.00##")
+        WSalebox.Text = Format(Val(WSalebox.Text) - oldTaxAmount + tax, "0.00##")
 
         'same for bulk
-        cm = GetTaxF(Val(Pricebox.Text), Val(bulkBox.Text), OLDTAX, tax0)
-        If tax0 = 0 Then
-            tax = (Val(bulkBox.Text) - cm) * (Val(Taxbox.Text) / 100)
+        oldTaxAmount = GetTaxF(Val(Pricebox.Text), Val(bulkBox.Text), OLDTAX, taxA)
+        If taxA = 0 Then
+            tax = (Val(bulkBox.Text) - oldTaxAmount) * (Val(Taxbox.Text) / 100)
         Else
             tax = (Val(Pricebox.Text) * (Val(Taxbox.Text) / 100))
         End If
-        bulkBox.Text = Format((Val(bulkBox.Text) - cm + tax), "0.00##")
+        bulkBox.Text = Format((Val(bulkBox.Text) - oldTaxAmount + tax), "0.00##")
 
         'same for trade
-        cm = GetTaxF(Val(Pricebox.Text), Val(Tradebox.Text), OLDTAX, tax0)
-        If tax0 = 0 Then
-            tax = (Val(Tradebox.Text) - cm) * (Val(Taxbox.Text) / 100)
+        oldTaxAmount = GetTaxF(Val(Pricebox.Text), Val(Tradebox.Text), OLDTAX, taxA)
+        If taxA = 0 Then
+            tax = (Val(Tradebox.Text) - oldTaxAmount) * (Val(Taxbox.Text) / 100)
         Else
             tax = (Val(Pricebox.Text) * (Val(Taxbox.Text) / 100))
         End If
-        Tradebox.Text = Format(Val(Tradebox.Text) - cm + tax, "0.00##")
+        Tradebox.Text = Format(Val(Tradebox.Text) - oldTaxAmount + tax, "0.00##")
 
         'same for retail
-        cm = GetTaxF(Val(Pricebox.Text), Val(Retailbox.Text), OLDTAX, tax0)
-        If tax0 = 0 Then
-            tax = (Val(Retailbox.Text) - cm) * (Val(Taxbox.Text) / 100)
+        oldTaxAmount = GetTaxF(Val(Pricebox.Text), Val(Retailbox.Text), OLDTAX, taxA)
+        If taxA = 0 Then
+            tax = (Val(Retailbox.Text) - oldTaxAmount) * (Val(Taxbox.Text) / 100)
         Else
             tax = (Val(Pricebox.Text) * (Val(Taxbox.Text) / 100))
         End If
-        Retailbox.Text = Format(Val(Retailbox.Text) - cm + tax, "0.00##")
+        Retailbox.Text = Format(Val(Retailbox.Text) - oldTaxAmount + tax, "0.00##")
 
 
         ' The sells have just changed, so markups and taxes are worked out again from them.
@@ -141,48 +141,48 @@ Partial Public Class partInputForm
     ''' sell.
     ''' </summary>
     Private Sub WSalePerBox_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WSalePerBox.Leave
-        Dim tax0 As Decimal
+        Dim taxA As Decimal
 
         If GSTCk.Checked = True Then
-            tax0 = 0.0
+            taxA = 0.0
         Else
-            tax0 = 1.0
+            taxA = 1.0
         End If
-        WSalebox.Text = Format(GetSellF(Val(Pricebox.Text), Val(WSalePerBox.Text), Val(Taxbox.Text), tax0), "0.00##")
-        Taxwbox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(WSalebox.Text), Val(Taxbox.Text), tax0), "0.00")
+        WSalebox.Text = Format(GetSellF(Val(Pricebox.Text), Val(WSalePerBox.Text), Val(Taxbox.Text), taxA), "0.00##")
+        Taxwbox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(WSalebox.Text), Val(Taxbox.Text), taxA), "0.00")
     End Sub
     Private Sub BulkPerBox_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BulkPerBox.Leave
-        Dim tax0 As Decimal
+        Dim taxA As Decimal
 
         If GSTCk.Checked = True Then
-            tax0 = 0.0
+            taxA = 0.0
         Else
-            tax0 = 1.0
+            taxA = 1.0
         End If
-        bulkBox.Text = Format(GetSellF(Val(Pricebox.Text), Val(BulkPerBox.Text), Val(Taxbox.Text), tax0), "0.00##")
-        TaxBBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(bulkBox.Text), Val(Taxbox.Text), tax0), "0.00")
+        bulkBox.Text = Format(GetSellF(Val(Pricebox.Text), Val(BulkPerBox.Text), Val(Taxbox.Text), taxA), "0.00##")
+        TaxBBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(bulkBox.Text), Val(Taxbox.Text), taxA), "0.00")
     End Sub
 
     Private Sub RetailPerBox_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RetailPerBox.Leave
-        Dim tax0 As Decimal
+        Dim taxA As Decimal
         If GSTCk.Checked = True Then
-            tax0 = 0.0
+            taxA = 0.0
         Else
-            tax0 = 1.0
+            taxA = 1.0
         End If
-        Retailbox.Text = Format(GetSellF(Val(Pricebox.Text), Val(RetailPerBox.Text), Val(Taxbox.Text), tax0), "0.00##")
-        TaxRBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(Retailbox.Text), Val(Taxbox.Text), tax0), "0.00")
+        Retailbox.Text = Format(GetSellF(Val(Pricebox.Text), Val(RetailPerBox.Text), Val(Taxbox.Text), taxA), "0.00##")
+        TaxRBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(Retailbox.Text), Val(Taxbox.Text), taxA), "0.00")
     End Sub
 
     Private Sub TradePerBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TradePerBox.Leave
-        Dim tax0 As Decimal
+        Dim taxA As Decimal
         If GSTCk.Checked = True Then
-            tax0 = 0.0
+            taxA = 0.0
         Else
-            tax0 = 1.0
+            taxA = 1.0
         End If
-        Tradebox.Text = Format(GetSellF(Val(Pricebox.Text), Val(TradePerBox.Text), Val(Taxbox.Text), tax0), "0.00##")
-        TaxTBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(Tradebox.Text), Val(Taxbox.Text), tax0), "0.00")
+        Tradebox.Text = Format(GetSellF(Val(Pricebox.Text), Val(TradePerBox.Text), Val(Taxbox.Text), taxA), "0.00##")
+        TaxTBox.Text = Format(GetTaxF(Val(Pricebox.Text), Val(Tradebox.Text), Val(Taxbox.Text), taxA), "0.00")
     End Sub
 
 

@@ -387,14 +387,14 @@ Partial Public Class partInputForm
         ' A file already in the pictures folder is only referenced, whichever slash each path uses.
         ' Any other file is copied in under the same name.
         If Trim(UCase(FName)).Replace("\", "/") = UCase(path + FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)).Replace("\", "/") Then
-            Rub = FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)
+            bareName = FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)
         Else
-            Rub = FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)
+            bareName = FName.Substring(FName.LastIndexOfAny({"\"c, "/"c}) + 1)
             Err.Clear()
-            FileCopy(FName, path + Rub)
+            FileCopy(FName, path + bareName)
             If Err.Number <> 0 Then MsgBox("The picture could not be copied to " & path, MsgBoxStyle.Critical) : Exit Sub
         End If
-        PictureBox.Text = Trim(Rub)
+        PictureBox.Text = Trim(bareName)
         PictureBox.Focus()
 
         On Error Resume Next

@@ -179,12 +179,12 @@ Module priceModule
         Public Bwhole0 As String
     End Structure
 
-    Public Enum vartyp
-        str_type = 3
+    Public Enum rectypes
+        compsetup = 3
     End Enum
 
     Public Enum doctypes
-        picedit = 30
+        stickerlist = 30
     End Enum
 
     ' Record lengths; Len() of a structure holding an array of structures is wrong under Mono.
@@ -219,7 +219,7 @@ Module priceModule
     Public fielddata(0) As String
     Public fieldlist(0) As String
     Public listindex, CNT, I As Integer
-    Public Rub As String
+    Public bareName As String
     Public temp, tax As Decimal
     Public stickercount, settingsLoaded, startrow As Integer
     Public alinex, aliney, stkHeight, stkWidth, LeftMargin, rightMargin, PriceLeft As Double
@@ -272,7 +272,7 @@ Module priceModule
             Case 10 : FileGet(fnum, custrec0, recnum)
             Case 11 : FileGet(fnum, fileNote0, recnum)
             Case 14 : FileGet(fnum, importsetup0, recnum)
-            Case vartyp.str_type : FileGet(fnum, CompSetup0, recnum)
+            Case rectypes.compsetup : FileGet(fnum, CompSetup0, recnum)
         End Select
         FileClose(fnum)
     End Sub
@@ -285,7 +285,7 @@ Module priceModule
             Case 10 : FilePut(fnum, custrec0, recnum)
             Case 11 : FilePut(fnum, fileNote0, recnum)
             Case 14 : FilePut(fnum, importsetup0, recnum)
-            Case vartyp.str_type : FilePut(fnum, CompSetup0, recnum)
+            Case rectypes.compsetup : FilePut(fnum, CompSetup0, recnum)
         End Select
         FileClose(fnum)
     End Sub

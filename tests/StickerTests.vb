@@ -100,7 +100,7 @@ Public Class StickerTests
         stickers.setsetings()
         stickers.seqPartNumBox.Text = "700" : stickers.seqcountbox.Text = "25"
         Run(stickers, "addseqBut_Click")
-        doctype = doctypes.picedit
+        doctype = doctypes.stickerlist
         startrow = 2
         Run(parts, "PrintDocument1_BeginPrint", Nothing, New Printing.PrintEventArgs())
         Dim page As New Bitmap(850, 1100)
