@@ -48,8 +48,7 @@ Partial Public Class Importform
         If MsgBox("Do You Wish To Save Settings", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = vbYes Then
             savesettings()
             ' The settings file is the stock file name plus ".pbi".
-            Dim fnam0 As String = Trim(bwNameBox.Text) & ".pbi"
-            saveone(fnam0, 0, 1, 14, importLN)
+            saveone(Trim(bwNameBox.Text) & ".pbi", 0, 1, 14, importLN)
 
         End If
         ' The form is disabled while the import runs. Both the cancel path and the end of the
@@ -146,7 +145,7 @@ importfail:
     End Sub
 
     Private Sub dfNoteBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dfNoteBox.Enter
-        priceform.C1Spell1.CheckTyping(DirectCast(dfNoteBox, System.Windows.Forms.Control))
+        priceform.C1Spell1.CheckTyping(dfNoteBox)
 
     End Sub
     Private Sub tmaxbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmaxbut.Click

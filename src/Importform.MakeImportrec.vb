@@ -79,27 +79,27 @@ Partial Public Class Importform
         ' Removes included tax from both prices, taking amount * rate / (100 + rate) off each. At
         ' rate 15, a price of 115 loses 15 and becomes 100.
         If costTaxCK.Checked = True And GSTCk.Checked = True Then
-            tax = CType(Val(partrec0.tax0), Decimal)
-            tax = CType(((Val(partrec0.buy0) / (100 + tax)) * (tax)), Decimal)
-            partrec0.buy0 = (CType(Val(partrec0.buy0), Double) - tax).ToString & " "
+            tax = Val(partrec0.tax0)
+            tax = (Val(partrec0.buy0) / (100 + tax)) * (tax)
+            partrec0.buy0 = (Val(partrec0.buy0) - tax).ToString & " "
             ' The rate is reloaded because tax now holds the tax amount taken off buy, not the
             ' rate.
-            tax = CType(Val(partrec0.tax0), Decimal)
-            tax = CType(((Val(partrec0.cost0) / (100 + tax)) * (tax)), Decimal)
-            partrec0.cost0 = (CType(Val(partrec0.cost0), Double) - tax).ToString & " "
+            tax = Val(partrec0.tax0)
+            tax = (Val(partrec0.cost0) / (100 + tax)) * (tax)
+            partrec0.cost0 = (Val(partrec0.cost0) - tax).ToString & " "
         End If
 
         ' taxA is 0 when GST is ticked and 1 otherwise. It is passed to GetSellF for every markup
         ' tier, and TaxBeforMarkup0 stores the same choice.
         Dim taxA As Decimal
         If GSTCk.Checked Then
-            taxA = CType(0, Decimal)
+            taxA = 0
         Else
             taxA = 1
         End If
 
         ' Reset to the rate, since the tax-strip block may have left an amount in tax.
-        tax = CType(Val(partrec0.tax0), Decimal)
+        tax = Val(partrec0.tax0)
         'whole sale
         If Val(WSalebox.Text) > 0 Then
             partrec0.wholeSale0 = Trim(fielddata(Val(WSalebox.Text))).PadRight(10)
@@ -109,7 +109,7 @@ Partial Public Class Importform
                 partrec0.wholeSale0 = Mid((Val(partrec0.wholeSale0) + Val(partrec0.wholeSale0) * (tax / 100)).ToString.PadRight(10), 1, 10)
             End If
         ElseIf Val(WSalePerBox.Text) > 0 Then
-            temp = GetSellF(CType(Val(partrec0.cost0), Decimal), CType(Val(WSalePerBox.Text), Decimal), tax, taxA)
+            temp = GetSellF(Val(partrec0.cost0), Val(WSalePerBox.Text), tax, taxA)
             partrec0.wholeSale0 = Mid(temp.ToString.PadRight(10), 1, 10)
         Else
             ' Cost here is already tax-stripped when that option was applied above.
@@ -123,7 +123,7 @@ Partial Public Class Importform
                 partrec0.Bulk0 = Mid((Val(partrec0.Bulk0) + Val(partrec0.Bulk0) * (tax / 100)).ToString.PadRight(10), 1, 10)
             End If
         ElseIf Val(BulkPerBox.Text) > 0 Then
-            temp = GetSellF(CType(Val(partrec0.cost0), Decimal), CType(Val(BulkPerBox.Text), Decimal), tax, taxA)
+            temp = GetSellF(Val(partrec0.cost0), Val(BulkPerBox.Text), tax, taxA)
             partrec0.Bulk0 = Mid(temp.ToString.PadRight(10), 1, 10)
         Else
             partrec0.Bulk0 = Mid(Trim(partrec0.cost0).PadRight(10), 1, 10)
@@ -137,7 +137,7 @@ Partial Public Class Importform
                 partrec0.Trade0 = Mid((Val(partrec0.Trade0) + Val(partrec0.Trade0) * (tax / 100)).ToString.PadRight(10), 1, 10)
             End If
         ElseIf Val(TradePerBox.Text) > 0 Then
-            temp = GetSellF(CType(Val(partrec0.cost0), Decimal), CType(Val(TradePerBox.Text), Decimal), tax, taxA)
+            temp = GetSellF(Val(partrec0.cost0), Val(TradePerBox.Text), tax, taxA)
             partrec0.Trade0 = Mid(temp.ToString.PadRight(10), 1, 10)
         Else
             partrec0.Trade0 = Mid(Trim(partrec0.cost0).PadRight(10), 1, 10)
@@ -150,7 +150,7 @@ Partial Public Class Importform
                 partrec0.Retail0 = Mid((Val(partrec0.Retail0) + Val(partrec0.Retail0) * (tax / 100)).ToString.PadRight(10), 1, 10)
             End If
         ElseIf Val(RetailPerBox.Text) > 0 Then
-            temp = GetSellF(CType(Val(partrec0.cost0), Decimal), CType(Val(RetailPerBox.Text), Decimal), tax, taxA)
+            temp = GetSellF(Val(partrec0.cost0), Val(RetailPerBox.Text), tax, taxA)
             partrec0.Retail0 = Mid(temp.ToString.PadRight(10), 1, 10)
         Else
             partrec0.Retail0 = Mid(Trim(partrec0.cost0).PadRight(10), 1, 10)

@@ -61,13 +61,9 @@ Partial Public Class Importform
         mainpanel.Enabled = True
         FileListBox.Visible = False
 
-        Dim temp As String
-        temp = Trim(bwNameBox.Text) & ".pbi"
-        Dim index As Integer = 0
-        Dim In1 As Integer = 1
         ' The same file name and arguments are used by saveone in okbut_Click, so a setup saved
         ' there loads back here.
-        Call loadone(temp, index, In1, 14, importLN)
+        Call loadone(Trim(bwNameBox.Text) & ".pbi", 0, 1, 14, importLN)
         ' loadsettings copies importsetup0 into the controls, so it runs only after the setup has
         ' been read.
         loadsettings()
@@ -175,11 +171,7 @@ Partial Public Class Importform
 
         ' importsetup0 is filled from the controls before saveone writes it.
         Call savesettings()
-        Dim temp As String
-        temp = Trim(bwNameBox.Text) & ".pbi"
-        Dim index As Integer = 0
-        Dim In1 As Integer = 1
-        Call saveone(temp, index, In1, 14, importLN)
+        Call saveone(Trim(bwNameBox.Text) & ".pbi", 0, 1, 14, importLN)
 
         Exit Sub
     End Sub

@@ -111,11 +111,11 @@ Partial Public Class barcodeForm
         If (e.KeyData = Keys.Return) Or e.KeyData = Keys.Down Then
             ' Moves forward through tab stops, into nested containers, wrapping at the end.
             ' Suppressing the key keeps it from also acting in the control.
-            Me.SelectNextControl(CType(sender, Control), True, True, True, True)
+            Me.SelectNextControl(sender, True, True, True, True)
             e.SuppressKeyPress = True
         End If
         If e.KeyData = Keys.Up Then
-            Me.SelectNextControl(CType(sender, Control), False, True, True, True)
+            Me.SelectNextControl(sender, False, True, True, True)
             e.SuppressKeyPress = True
         End If
     End Sub

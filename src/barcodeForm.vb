@@ -24,14 +24,9 @@ Partial Public Class barcodeForm
         ' Any failing step, including a missing file, is skipped and loading carries on.
         ' settingsLoaded is still set, and the boxes keep whatever they held.
         On Error Resume Next
-        Dim superfile As String = "StkSetup" & computer & ".fil"
-        Dim branchnum As Integer = 0
-        Dim section As Integer = 1
-        loadone(superfile, branchnum, section, rectypes.compsetup, compsetupln)
+        loadone("StkSetup" & computer & ".fil", 0, 1, rectypes.compsetup, compsetupln)
         settingsLoaded = 1
-        Dim tempval As Double
-        tempval = Val(CompSetup0.barcodeType0)
-        ComboBox_Symbology.SelectedIndex = tempval
+        ComboBox_Symbology.SelectedIndex = Val(CompSetup0.barcodeType0)
         BarWidthBox.Text = Trim(CompSetup0.BarWidth0)
         barHeightBox.Text = Trim(CompSetup0.Barcodeheight0)
         pagealineBox.Text = Val(CompSetup0.pagetop0).ToString
@@ -64,7 +59,6 @@ Partial Public Class barcodeForm
     End Sub
 
     Public Sub setsetings()
-        Dim objsize As Size
         pendingLabel.Text = stickercount.ToString
         ' Alignment offsets come from the stored setup, not from any box on this form. They are
         ' subtracted from the page offsets below.
@@ -178,8 +172,7 @@ Partial Public Class barcodeForm
         If priceRightJustCk.Checked = True Then
             ' This uses the label's current width, so it must run after the label's font and text
             ' are set above.
-            objsize = PriceLabel.Size
-            PriceLeft = stkWidth - (objsize.Width + rightMargin)
+            PriceLeft = stkWidth - (PriceLabel.Size.Width + rightMargin)
         Else
             PriceLeft = LeftMargin
         End If
@@ -237,10 +230,7 @@ Partial Public Class barcodeForm
         CompSetup0.fontBusName0 = Trim(bNameCombo.Text).PadRight(2)
         CompSetup0.fontPrice0 = Trim(PriceCombo.Text).PadRight(2)
         CompSetup0.fontDescription0 = Trim(DescriptionCombo.Text).PadRight(2)
-        Dim superfile As String = "StkSetup" & computer & ".fil"
-        Dim branchnum As Integer = 0
-        Dim section As Integer = 1
-        saveone(superfile, branchnum, section, rectypes.compsetup, compsetupln)
+        saveone("StkSetup" & computer & ".fil", 0, 1, rectypes.compsetup, compsetupln)
     End Sub
 
     Private Sub ComboBox_Symbology_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Symbology.SelectedIndexChanged

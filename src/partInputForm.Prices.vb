@@ -7,8 +7,7 @@ Partial Public Class partInputForm
 
         ' Val reads only the leading number, with "." as the decimal point; empty text gives 0.
         ' Leaving the cost below the buy price raises cost to the buy price.
-        Dim vp As Boolean = Val(buyBox.Text) > Val(Pricebox.Text)
-        If vp = True Then
+        If Val(buyBox.Text) > Val(Pricebox.Text) Then
             Pricebox.Text = buyBox.Text
         End If
 
@@ -16,8 +15,7 @@ Partial Public Class partInputForm
         ' Sells are rebuilt from their markups only when the cost differs from OLDCOST.
         ' CALCbox_Leave then runs last, so percentages and taxes are worked out from the new sells
         ' and every price box is reformatted.
-        vp = OLDCOST = curcost
-        If vp = False Then
+        If OLDCOST <> curcost Then
             Call WSalePerBox_Leave(0, e)
             Call BulkPerBox_Leave(0, e)
             Call TradePerBox_Leave(0, e)
@@ -33,8 +31,7 @@ Partial Public Class partInputForm
         ' The month-year stamp is renewed only when the cost on screen differs from the cost in
         ' partrec0. Trim is needed because Str puts a leading space before a positive number; Mid
         ' then takes the last two digits of a four-digit year.
-        Dim nopop = (Val(Pricebox.Text) = Val(partrec0.cost0))
-        If nopop = True Then
+        If Val(Pricebox.Text) = Val(partrec0.cost0) Then
         Else
             dateBox.Text = Format(Month(Now), "00") & "-" & Mid(Trim(Str(Year(Now))), 3, 2)
         End If
@@ -246,9 +243,8 @@ Partial Public Class partInputForm
         Me.BringToFront()
         If custnum > 0 Then
             supplierbox.Text = Trim(Str(custnum))
-            Dim nam As String = "SNamedata.bw1"            ' file to access 
             ' Fills custrec0 for custnum, and the supplier label is read from it.
-            Call loadone(nam, 0, custnum, 10, custln)
+            Call loadone("SNamedata.bw1", 0, custnum, 10, custln)
             supLabel.Text = custrec0.name0
         End If
 

@@ -284,7 +284,7 @@ Partial Public Class partInputForm
     End Sub
 
     Private Sub exitbut_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles exitbut.MouseEnter, AskQutCk.MouseEnter, AskCostCk.MouseEnter, AskDisCk.MouseEnter, AskPriceCk.MouseEnter, PackBox.MouseEnter, BinBox.MouseEnter, TempTagCk.MouseEnter, DontPrnRetailCk.MouseEnter, HireCk.MouseEnter, OnHireCk.MouseEnter, addvaluebox.MouseEnter, listsuppBut.MouseEnter, LinkQtyBox.MouseEnter, LinkQtyBox.Enter, LinkPartnumBox.MouseEnter, LinkPartnumBox.Enter, catLabel.MouseEnter, supLabel.MouseEnter, PictBut.MouseEnter, PictBut.Enter, OkNextBut.MouseEnter, OkNextBut.Enter, OkCOPYBut.Enter, OkCOPYBut.MouseEnter, MustHaveCk.MouseEnter, BuildCk.MouseEnter, minStkCk.MouseEnter, addQutBox.MouseEnter
-        helpbox.Text = CType(sender.tag, String)
+        helpbox.Text = sender.tag
     End Sub
 
     Private Sub helpBut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles helpBut.Click
@@ -353,7 +353,7 @@ Partial Public Class partInputForm
     End Sub
 
     Private Sub namebox_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PartBox.MouseEnter, helpBut.MouseEnter, tmaxbut.MouseEnter, texitbut.MouseEnter, Tminbut.MouseEnter, okbut.MouseEnter, Docbut.MouseEnter, Printbut.MouseEnter, Desbox.MouseEnter, Taxbox.MouseEnter, WSalebox.MouseEnter, Pricebox.MouseEnter, Catologbox.MouseEnter, Catbox.MouseEnter, supplierbox.MouseEnter, Normbox.MouseEnter, Stockbox.MouseEnter, GroupBox.MouseEnter, RBackNum.MouseEnter, Retailbox.MouseEnter, Tradebox.MouseEnter, ReOrderBox.MouseEnter, OnOrderBox.MouseEnter, PictureBox.MouseEnter, pointsBox.MouseEnter, BuildBut.MouseEnter, NoteBox.MouseEnter, listCatBut.MouseEnter, GSTCk.MouseEnter, RetailPerBox.MouseEnter, TradePerBox.MouseEnter, WSalePerBox.MouseEnter, TaxRBox.MouseEnter, TaxTBox.MouseEnter, Taxwbox.MouseEnter, dateBox.MouseEnter, RollbackCk.MouseEnter, TaxBBox.MouseEnter, BulkPerBox.MouseEnter, bulkBox.MouseEnter, buyBox.MouseEnter, bOrdBox.MouseEnter
-        helpbox.Text = CType(sender.tag, String)
+        helpbox.Text = sender.tag
     End Sub
 
     Private Sub PictBut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictBut.Click
@@ -469,20 +469,20 @@ Partial Public Class partInputForm
     End Sub
 
     Private Sub PartBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PartBox.Enter
-        helpbox.Text = CType(sender.tag, String)
+        helpbox.Text = sender.tag
         PartBox.BackColor = Color.White
         repLabel.Visible = False
     End Sub
 
     Private Sub buyBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles buyBox.Enter
-        helpbox.Text = CType(sender.tag, String)
+        helpbox.Text = sender.tag
         ' The buy price on entry is kept so that leaving the box can tell whether it changed.
         OLDBUY = CDec(Val(buyBox.Text))
         CALCbox_Leave(0, e)
     End Sub
 
     Private Sub Pricebox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pricebox.Enter
-        helpbox.Text = CType(sender.tag, String)
+        helpbox.Text = sender.tag
         OLDCOST = CDec(Val(Pricebox.Text))
         CALCbox_Leave(0, e)
     End Sub
