@@ -40,7 +40,7 @@ Partial Public Class Importform
         ' setups there.
         If FileListBox.Items.Count = 0 Then
 
-            MsgBox("No Import file have been saved Just type in a name for a new file.", 0, "No Files")
+            MsgBox("No Import file have been saved Just type in a name for a new file.", MsgBoxStyle.OkOnly, "No Files")
             Exit Sub
 
         End If
@@ -121,19 +121,19 @@ Partial Public Class Importform
         PartBox.Focus()
         If Trim(bwNameBox.Text) = "" Then
             Beep()
-            MsgBox("A Stock File Name has not been entered", 16)
+            MsgBox("A Stock File Name has not been entered", MsgBoxStyle.Critical)
             Exit Sub
         End If
         ' Val gives 0 for blank or non-numeric text, so these are rejected along with zero and
         ' negatives.
         If Val(FieldsBox.Text) < 1 Then
             Beep()
-            MsgBox("Number of fields has not been entered", 16)
+            MsgBox("Number of fields has not been entered", MsgBoxStyle.Critical)
             Exit Sub
         End If
         If Trim(FromFileBox.Text) = "" Then
             Beep()
-            MsgBox("A file to import has not been Selected", 16)
+            MsgBox("A file to import has not been Selected", MsgBoxStyle.Critical)
             Exit Sub
         End If
 
@@ -154,18 +154,18 @@ Partial Public Class Importform
 
         If Trim(bwNameBox.Text) = "" Then
             Beep()
-            MsgBox("A Stock File Name has not been entered", 16)
+            MsgBox("A Stock File Name has not been entered", MsgBoxStyle.Critical)
             Exit Sub
         End If
 
         If Val(FieldsBox.Text) < 1 Then
             Beep()
-            MsgBox("Number of fields has not been entered", 16)
+            MsgBox("Number of fields has not been entered", MsgBoxStyle.Critical)
             Exit Sub
         End If
         If Trim(FromFileBox.Text) = "" Then
             Beep()
-            MsgBox("A file to import has not been Selected", 16)
+            MsgBox("A file to import has not been Selected", MsgBoxStyle.Critical)
             Exit Sub
         End If
 
@@ -470,7 +470,7 @@ Partial Public Class Importform
                 If Mid(bareName, I, 1) < "0" Or Mid(bareName, I, 1) > "9" Then
 
                     If Not Mid(bareName, I, 1) = "-" And Not Mid(bareName, I, 1) = "_" Then
-                        MsgBox("This File Name has Punchuation or Spaces in it, please remove in new file name!", 16, "BAD FILE NAME")
+                        MsgBox("This File Name has Punchuation or Spaces in it, please remove in new file name!", MsgBoxStyle.Critical, "BAD FILE NAME")
                         Beep()
                         ' Focus goes back to the name box at the first bad character, so the rest
                         ' of the name is not checked.

@@ -152,7 +152,7 @@ Partial Public Class partInputForm
             partrec0.recordNum0 = Format(partrecnum, "####0")
             part0(partrecnum) = partrec0
             parttemp0(listnum) = partrec0
-            SAVEONE(FILENAME + ".Pbf", 0, partrecnum, 1, 416)
+            saveone(FILENAME + ".Pbf", 0, partrecnum, 1, 416)
         Else
             ' After this call, a partarayENDI of 0 means the save failed. The in-memory arrays are
             ' then left as they were, and nopartnum tells the callers to keep the entered part.
@@ -176,9 +176,9 @@ Partial Public Class partInputForm
             Next
             ' New parts get empty sales records in the current tax-year file and the two years
             ' before it, all at the same record number.
-            SAVEONE(FILENAME + taxyear + ".Pbs", 0, partrecnum, 8, saleLn)
-            SAVEONE(FILENAME + Trim(Str(Val(taxyear) - 1)) + ".Pbs", 0, partrecnum, 8, saleLn)
-            SAVEONE(FILENAME + Trim(Str(Val(taxyear) - 2)) + ".Pbs", 0, partrecnum, 8, saleLn)
+            saveone(FILENAME + taxyear + ".Pbs", 0, partrecnum, 8, saleLn)
+            saveone(FILENAME + Trim(Str(Val(taxyear) - 1)) + ".Pbs", 0, partrecnum, 8, saleLn)
+            saveone(FILENAME + Trim(Str(Val(taxyear) - 2)) + ".Pbs", 0, partrecnum, 8, saleLn)
             ' Clearing partnew makes the next OK update this record in place instead of adding it
             ' again.
             partnew = 0
